@@ -7,7 +7,6 @@ namespace SAPbobsCOM
     ///Represents the available deposit types.
     ///</summary>
     [System.Runtime.InteropServices.GuidAttribute("804AA1BE-5344-4C03-AB23-D2B3E7F2C572")]
-    [System.Runtime.InteropServices.TypeIdentifierAttribute("FC8030BE-F5D2-4B8E-8F92-44228FE30090", "SAPbobsCOM.BoDepositTypeEnum")]
     public enum BoDepositTypeEnum
     {
         
@@ -33,7 +32,6 @@ namespace SAPbobsCOM
     /// a different document type with no error on either side.
     /// </summary>
     [System.Runtime.InteropServices.GuidAttribute("2BC1DAED-2C85-5CB4-F4B8-B4268D83C524")]
-    [System.Runtime.InteropServices.TypeIdentifierAttribute("FC8030BE-F5D2-4B8E-8F92-44228FE30090", "SAPbobsCOM.BoDocumentTypes")]
     public enum BoDocumentTypes
     {
         
@@ -54,7 +52,6 @@ namespace SAPbobsCOM
     /// would post the payment against a customer.
     /// </summary>
     [System.Runtime.InteropServices.GuidAttribute("03104AC0-0DEC-4C3D-B1A0-833313B13E82")]
-    [System.Runtime.InteropServices.TypeIdentifierAttribute("FC8030BE-F5D2-4B8E-8F92-44228FE30090", "SAPbobsCOM.BoRcptTypes")]
     public enum BoRcptTypes
     {
         
@@ -78,7 +75,6 @@ namespace SAPbobsCOM
     ///Represents the default yes/no options.
     ///</summary>
     [System.Runtime.InteropServices.GuidAttribute("2BB4DFED-2B33-5CE2-F4A8-A4335A82E224")]
-    [System.Runtime.InteropServices.TypeIdentifierAttribute("FC8030BE-F5D2-4B8E-8F92-44228FE30090", "SAPbobsCOM.BoYesNoEnum")]
     public enum BoYesNoEnum
     {
         
@@ -99,7 +95,6 @@ namespace SAPbobsCOM
     /// if a member is renamed.
     /// </summary>
     [System.Runtime.InteropServices.GuidAttribute("180225F9-B385-4066-A96C-8A36103CC3C6")]
-    [System.Runtime.InteropServices.TypeIdentifierAttribute("FC8030BE-F5D2-4B8E-8F92-44228FE30090", "SAPbobsCOM.DepositsServiceDataInterfaces")]
     public enum DepositsServiceDataInterfaces
     {
         
@@ -127,7 +122,6 @@ namespace SAPbobsCOM
     /// not take the next free number.
     /// </summary>
     [System.Runtime.InteropServices.GuidAttribute("3C32A378-6229-4F47-B618-A15FFD6BA1F9")]
-    [System.Runtime.InteropServices.TypeIdentifierAttribute("FC8030BE-F5D2-4B8E-8F92-44228FE30090", "SAPbobsCOM.ServiceTypes")]
     public enum ServiceTypes
     {
         

@@ -74,43 +74,4 @@ namespace SAPbobsCOM
         public virtual extern string GetXMLSchema();
         #endregion
     }
-    
-    /// <summary>
-    /// DefaultMember Item matches DispId 0; change both together or neither.
-    /// </summary>
-    [Guid("12F4FB44-9AA1-4245-BD03-FB2701D076F5")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
-    [DefaultMember("Item")]
-    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    public interface IElectronicSeriesCollection
-    {
-        
-        #region Methods
-        
-        [DispId(0)]
-        [return: MarshalAs(UnmanagedType.Interface)]
-        ElectronicSeries Item([MarshalAs(UnmanagedType.Struct)] [In()] object vtIndex);
-        
-        /// <summary>
-        /// The returned object belongs to the collection, so edits show up in ToXMLString.
-        /// </summary>
-        [return: MarshalAs(UnmanagedType.Interface)]
-        [DispId(2)]
-        ElectronicSeries Add();
-        
-        [DispId(3)]
-        void ToXMLFile([MarshalAs(UnmanagedType.BStr)] [In()] string bstrFileName);
-        
-        /// <summary>
-        /// Serialises the whole collection, including added entries.
-        /// </summary>
-        [DispId(4)]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        string ToXMLString();
-        
-        [return: MarshalAs(UnmanagedType.BStr)]
-        [DispId(5)]
-        string GetXMLSchema();
-        #endregion
-    }
 }

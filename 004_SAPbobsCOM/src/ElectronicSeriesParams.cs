@@ -60,37 +60,4 @@ namespace SAPbobsCOM
         public virtual extern void FromXMLString([MarshalAs(UnmanagedType.BStr)] [In()] string bstrXML);
         #endregion
     }
-    
-    /// <summary>
-    /// IDispatch interface; DispIds, not member order, link these calls to the class.
-    /// </summary>
-    [Guid("BF155CD1-2E7B-48F7-A858-A46234B3E860")]
-    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
-    public interface IElectronicSeriesParams
-    {
-        
-        #region Methods
-        
-        [DispId(1)]
-        void ToXMLFile([MarshalAs(UnmanagedType.BStr)] [In()] string bstrFileName);
-        
-        [DispId(2)]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        string ToXMLString();
-        
-        [return: MarshalAs(UnmanagedType.BStr)]
-        [DispId(3)]
-        string GetXMLSchema();
-        
-        [DispId(4)]
-        void FromXMLFile([MarshalAs(UnmanagedType.BStr)] [In()] string bstrFileName);
-        
-        /// <summary>
-        /// Takes the XML text itself, not a path.
-        /// </summary>
-        [DispId(5)]
-        void FromXMLString([MarshalAs(UnmanagedType.BStr)] [In()] string bstrXML);
-        #endregion
-    }
 }

@@ -57,37 +57,4 @@ namespace SAPbobsCOM
         public virtual extern void FromXMLString([MarshalAs(UnmanagedType.BStr)] [In()] string bstrXML);
         #endregion
     }
-    
-    /// <summary>
-    /// IDispatch interface; DispIds 1 to 5 must match EmailGroupClass.
-    /// </summary>
-    [Guid("D8325598-0B83-4C2D-9A81-A02E2BEE4A82")]
-    [TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
-    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
-    public interface IEmailGroup
-    {
-        
-        #region Methods
-        
-        [DispId(1)]
-        void ToXMLFile([MarshalAs(UnmanagedType.BStr)] [In()] string bstrFileName);
-        
-        [return: MarshalAs(UnmanagedType.BStr)]
-        [DispId(2)]
-        string ToXMLString();
-        
-        [DispId(3)]
-        [return: MarshalAs(UnmanagedType.BStr)]
-        string GetXMLSchema();
-        
-        /// <summary>
-        /// Loads the group from an XML file; input that breaks the schema raises a COMException.
-        /// </summary>
-        [DispId(4)]
-        void FromXMLFile([MarshalAs(UnmanagedType.BStr)] [In()] string bstrFileName);
-        
-        [DispId(5)]
-        void FromXMLString([MarshalAs(UnmanagedType.BStr)] [In()] string bstrXML);
-        #endregion
-    }
 }

@@ -337,6 +337,10 @@ namespace SAPbobsCOM
 		public virtual extern string GetAsXML();
 		[DispId(31), MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern void SaveToFile([In, MarshalAs(UnmanagedType.BStr)] string FileName);
+		[DispId(1)]
+		public virtual extern DateTime TaxDate { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(2)]
+		public virtual extern JournalEntries_Lines Lines { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; }
 	}
 
 	/// <summary>
@@ -353,6 +357,22 @@ namespace SAPbobsCOM
 		public virtual extern void SetCurrentLine(int LineNum);
 		[DispId(4), MethodImpl(MethodImplOptions.InternalCall)]
 		public virtual extern void Add();
+		[DispId(1)]
+		public virtual extern string AccountCode { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(2)]
+		public virtual extern string ContraAccount { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(5)]
+		public virtual extern double Credit { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(6)]
+		public virtual extern double Debit { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(7)]
+		public virtual extern DateTime DueDate { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(8)]
+		public virtual extern DateTime ReferenceDate1 { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
+		[DispId(9)]
+		public virtual extern string ShortName { [MethodImpl(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImpl(MethodImplOptions.InternalCall)] [param: MarshalAs(UnmanagedType.BStr)] set; }
+		[DispId(10)]
+		public virtual extern DateTime TaxDate { [MethodImpl(MethodImplOptions.InternalCall)] get; [MethodImpl(MethodImplOptions.InternalCall)] set; }
 	}
 
 	/// <summary>
