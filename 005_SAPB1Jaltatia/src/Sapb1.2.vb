@@ -154,7 +154,7 @@ Partial Public Class Sapb1
                         If flgEnviarFactura Then
                             If flgNoSend Then
                                 MyLog.Log("Enviando a Sap la Factura cancelada" & _drH("DOC_ENTRY"))
-                                ret = SendInvoiceCanceled(_drH, dsDetalle.Tables("t_invoice_row"))
+                                ret = SendInvoiceCredit(_drH, dsDetalle.Tables("t_invoice_row"))
                             End If
                         End If
                     End If

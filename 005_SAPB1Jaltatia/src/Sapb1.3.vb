@@ -82,7 +82,7 @@ Partial Public Class Sapb1
                             End If
 
                             'Post the payment
-                            theReturn = SendPaymentInst(aThisRow, DsThisPaymentInvoices.Tables("t_payment_invoices"), DsThisPaymentChecks.Tables("t_payment_checks"), DsThisPaymentDeposits.Tables("t_payment_deposits"),
+                            theReturn = SendPayment(aThisRow, DsThisPaymentInvoices.Tables("t_payment_invoices"), DsThisPaymentChecks.Tables("t_payment_checks"), DsThisPaymentDeposits.Tables("t_payment_deposits"),
                                                         Row("GLAccount"), Row("bank_id") & " " & Row("account_num") & " " & Row("receipt_num"), Row("receipt_num"))
 
                             'log the result
@@ -91,7 +91,7 @@ Partial Public Class Sapb1
                             'If the error is due to a missing counter then wait half a second and try again
                             If theReturn.Contains("[ORCT.Series]") Then
                                 Thread.Sleep(500)
-                                theReturn = SendPaymentInst(aThisRow, DsThisPaymentInvoices.Tables("t_payment_invoices"), DsThisPaymentChecks.Tables("t_payment_checks"), DsThisPaymentDeposits.Tables("t_payment_deposits"), Row("GLAccount"), Row("bank_id") & " " & Row("account_num") & " " & Row("receipt_num"), Row("receipt_num"))
+                                theReturn = SendPayment(aThisRow, DsThisPaymentInvoices.Tables("t_payment_invoices"), DsThisPaymentChecks.Tables("t_payment_checks"), DsThisPaymentDeposits.Tables("t_payment_deposits"), Row("GLAccount"), Row("bank_id") & " " & Row("account_num") & " " & Row("receipt_num"), Row("receipt_num"))
                             End If
 
                             ' A reply starting with "[0]" counts as success, and the reference is

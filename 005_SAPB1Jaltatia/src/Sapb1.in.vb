@@ -484,7 +484,7 @@ Partial Public Class Sapb1
             If ConfigurationManager.AppSettings("SubDeposits") = "1" Then
                 sql = "select count(*) as total from " & ConfigurationManager.AppSettings("eSFADB") & ".dbo.vista_consola_subdepositos where esfa_status = '1' "
             Else
-                sql = "select count(*) as total from " & ConfigurationManager.AppSettings("eSFADB") & ".dbo.T_BANK_DEPOSIT where esfa_status = '1' "
+                sql = "select count(*) as total from " & ConfigurationManager.AppSettings("eSFADB") & ".dbo.T_BANK_DEPOSIT where esfa_status = '0' "
             End If
             If GetSingleValue(sql) <> "0" Then
                 result = True

@@ -113,7 +113,7 @@ Partial Public Class Sapb1
                             Continue For
                         End If
                         ' A cancelled invoice skips the no-payment check below and is sent with
-                        ' SendInvoiceCanceled.
+                        ' SendInvoiceCredit.
                         bCancelado = True
                     End If
 
@@ -161,7 +161,7 @@ Partial Public Class Sapb1
                         If bPagar Then
                             If bCancelado Then
                                 cls_helper.MyLog.Log("Enviando a Sap la Factura cancelada" & DrInv("DOC_ENTRY"))
-                                sResult = SendInvoiceCanceled(DrInv, DBInvData.Tables("t_invoice_row"))
+                                sResult = SendInvoiceCredit(DrInv, DBInvData.Tables("t_invoice_row"))
                             Else
                                 If DrInv("OBJECT_TYPE").ToString = "2" Then
                                     cls_helper.MyLog.Log("Enviando a Sap la Factura Credito" & DrInv("DOC_ENTRY"))
@@ -169,14 +169,14 @@ Partial Public Class Sapb1
                                     sResult = SendInvoiceCredit(DrInv, DBInvData.Tables("t_invoice_row"))
                                 ElseIf IsDBNull(DrInv("error_code")) Then
                                     cls_helper.MyLog.Log("Enviando a Sap la Factura " & DrInv("DOC_ENTRY"))
-                                    sResult = SendInvoice(DrInv, DBInvData.Tables("t_invoice_row"))
+                                    sResult = SendInvoiceCredit(DrInv, DBInvData.Tables("t_invoice_row"))
                                 ElseIf DrInv("error_code") = "9" Then  ' 9: Error en el procesamiento de 1 o mas pagos asignados 
                                     ' A null vm_reference means the invoice has no ERP reference
                                     ' yet, so the invoice is sent first and the payment is created
                                     ' afterwards.
                                     If IsDBNull(DrInv("vm_reference")) Then
                                         cls_helper.MyLog.Log("Enviando a Sap la Factura, para luego procesar el pago" & DrInv("DOC_ENTRY"))
-                                        sResult = SendInvoice(DrInv, DBInvData.Tables("t_invoice_row"))
+                                        sResult = SendInvoiceCredit(DrInv, DBInvData.Tables("t_invoice_row"))
 
                                         If sResult.Substring(0, 3) = "[0]" Then
                                             ' bProcesado is cleared because the invoice row is

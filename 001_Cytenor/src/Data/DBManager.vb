@@ -464,6 +464,7 @@ Namespace Data
                 dt.TableName = "Table"
                 rows = daResultSet.Update(qResult)
                 dt.TableName = tName
+                Return rows
             Catch e As System.Exception
                 Dim msg As Exception = e
                 Err.Raise(Err.Number, "Update", msg.Message)
@@ -684,6 +685,7 @@ Namespace Data
                 Dim bl_new_row As Boolean
                 i_ds = GetDatasetParaImportXML("Select *  from " & str_table_name & str_query, True, i_da, -1, i_con)
                 i_ds.Tables(0).TableName = str_table_name
+                CType(i_da.TableMappings("Table"), ITableMapping).DataSetTable = str_table_name
                 int_row = 0
                 _counter = 0
                 int_count = i_ds.Tables(0).Columns.Count
@@ -696,7 +698,7 @@ Namespace Data
 
                         For Each _row In an_row
                             If CType(_row("ColumnName"), String).ToUpper = "PASSWORD" Then
-                                row.Cells(_counter).Data.Text = cls_helper.Encrypt(row.Cells(_counter).Data.Text, cls_helper.encrypt_key)
+                                row.Cells(_counter).Data.Text = Helper.Encrypt(row.Cells(_counter).Data.Text)
                             End If
 
                             'Se le evalua para ver si es la primera vez que se va a crear el registro
@@ -731,7 +733,7 @@ Namespace Data
             Catch e As Exception
                 Return "ERR|" & e.Message
             Finally
-                If Me(-1) Is Nothing Then
+                If Me(-1) Is Nothing AndAlso i_con IsNot Nothing Then
                     i_con.Dispose() 'Se cierra la conexio si hubo conexión generada
                 End If
             End Try

@@ -297,3 +297,126 @@ SELECT d.doc_entry, d.system_company_id, d.serie_id, d.doc_num, d.user_id,
  INNER JOIN t_bank_deposit_row r ON r.doc_entry = d.doc_entry
   LEFT JOIN t_account a ON a.account_id = r.account_num;
 GO
+
+-- The documents cBase's sync loops send through the plug-in's senders (SyncSalesOrders, SyncInventoryTranfers,
+-- SyncDraftTransfers): a header per document, keyed on doc_entry and system_company_id, its lines in the
+-- table named <header>_row, and esfa_status ('0' pending, '1' sent, '-' failed), vm_reference (the ERP key)
+-- and error_description written back. t_sale_order and t_movbode are named by the plug-in (SomethingToDo);
+-- the other tables' names say what their columns hold.
+
+-- Sales orders (SendPureSalesOrder "1"); slp_code is the t_user.user_id of the salesperson.
+CREATE TABLE t_sale_order (
+    doc_entry int NOT NULL,
+    system_company_id varchar(20) NOT NULL,
+    doc_num int NULL,
+    series varchar(10) NULL,
+    canceled char(1) NULL,
+    hand_written char(1) NULL,
+    doc_date datetime NULL,
+    doc_due_date datetime NULL,
+    card_code varchar(20) NULL,
+    slp_code varchar(20) NULL,
+    comments varchar(254) NULL,
+    esfa_status char(1) NULL,
+    error_description varchar(100) NULL,
+    vm_reference varchar(20) NULL,
+    PRIMARY KEY (doc_entry, system_company_id)
+);
+GO
+
+CREATE TABLE t_sale_order_row (
+    doc_entry int NOT NULL,
+    system_company_id varchar(20) NOT NULL,
+    line_num int NOT NULL,
+    item_code varchar(20) NULL,
+    quantity numeric(19,6) NULL,
+    price numeric(19,6) NULL,
+    whs_code varchar(8) NULL,
+    PRIMARY KEY (doc_entry, system_company_id, line_num)
+);
+GO
+
+-- Warehouse movements of a route, sent as stock-transfer drafts (SendPureSalesOrder other than "1").
+CREATE TABLE t_movbode (
+    doc_entry int NOT NULL,
+    system_company_id varchar(20) NOT NULL,
+    esfa_series varchar(10) NULL,
+    esfa_doc_num int NULL,
+    fecha datetime NULL,
+    doc_due_date datetime NULL,
+    route_id varchar(20) NULL,
+    card_code varchar(20) NULL,
+    card_name varchar(100) NULL,
+    esfa_status char(1) NULL,
+    error_description varchar(100) NULL,
+    vm_reference varchar(20) NULL,
+    PRIMARY KEY (doc_entry, system_company_id)
+);
+GO
+
+-- Lines: the quantity of a part requested for a warehouse (sede).
+CREATE TABLE t_movbode_row (
+    doc_entry int NOT NULL,
+    system_company_id varchar(20) NOT NULL,
+    line_num int NOT NULL,
+    sede varchar(8) NULL,
+    part_id varchar(20) NULL,
+    req_qty numeric(19,6) NULL,
+    PRIMARY KEY (doc_entry, system_company_id, line_num)
+);
+GO
+
+-- Inventory transfers of a route from a warehouse to a location; doc_type 'TR' takes user_name as
+-- "<request DocEntry>|<request UDO DocEntry>|<UDO line>".
+CREATE TABLE t_inventory_transfer (
+    doc_entry int NOT NULL,
+    system_company_id varchar(20) NOT NULL,
+    route_id varchar(20) NULL,
+    user_id varchar(20) NULL,
+    user_name varchar(100) NULL,
+    type_document varchar(254) NULL,
+    doc_type varchar(5) NULL,
+    date_ datetime NULL,
+    warehouse_id varchar(8) NULL,
+    location_id varchar(8) NULL,
+    esfa_status char(1) NULL,
+    error_description varchar(100) NULL,
+    vm_reference varchar(20) NULL,
+    PRIMARY KEY (doc_entry, system_company_id)
+);
+GO
+
+-- Lines: item and quantity; erp is the line of the base transfer request.
+CREATE TABLE t_inventory_transfer_row (
+    doc_entry int NOT NULL,
+    system_company_id varchar(20) NOT NULL,
+    line_num int NOT NULL,
+    item_id varchar(20) NULL,
+    qty_product numeric(19,6) NULL,
+    erp int NULL,
+    PRIMARY KEY (doc_entry, system_company_id, line_num)
+);
+GO
+
+-- Transfer drafts (SendDraftTransfer).
+CREATE TABLE t_draft_transfer (
+    doc_entry int NOT NULL,
+    system_company_id varchar(20) NOT NULL,
+    fecha datetime NULL,
+    esfa_status char(1) NULL,
+    error_description varchar(100) NULL,
+    vm_reference varchar(20) NULL,
+    PRIMARY KEY (doc_entry, system_company_id)
+);
+GO
+
+CREATE TABLE t_draft_transfer_row (
+    doc_entry int NOT NULL,
+    system_company_id varchar(20) NOT NULL,
+    line_num int NOT NULL,
+    sede varchar(8) NULL,
+    part_id varchar(20) NULL,
+    req_qty numeric(19,6) NULL,
+    PRIMARY KEY (doc_entry, system_company_id, line_num)
+);
+GO
