@@ -134,7 +134,7 @@ Public Class QueryBuilder
         Return Me
     End Function
     Public Function Insert(ByVal [field] As ExpressionBuilder, ByVal value As Date) As QueryBuilder
-        Insert([field], AddExp(value.ToString(DBManager.DateSystemFormat)).ConvertToDate, False)
+        Insert([field], AddExp("'" & value.ToString(DBManager.DateSystemFormat) & "'").ConvertToDate, False)
         Return Me
     End Function
 

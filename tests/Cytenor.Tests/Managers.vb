@@ -1,0 +1,39 @@
+Imports Cytenor.Data
+
+''' <summary>
+''' A DBManager as a caller writes one. The engine is read while the base class is built, so each
+''' engine is its own class; the connection string is read on use, with the data folder Folder.
+''' </summary>
+Public Class MssqlManager
+    Inherits DBManager
+
+    Public Folder As String
+
+    Protected Overrides ReadOnly Property ConnectionString As String
+        Get
+            Return "Data Source=" & Folder & ";Initial Catalog=cytenor"
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property SequenceTableName As String
+        Get
+            Return "DB_SEQUENCE"
+        End Get
+    End Property
+
+    Protected Overrides ReadOnly Property DatabaseEngine As DatabaseEngine
+        Get
+            Return DatabaseEngine.MSSQL
+        End Get
+    End Property
+End Class
+
+Public Class OracleManager
+    Inherits MssqlManager
+
+    Protected Overrides ReadOnly Property DatabaseEngine As DatabaseEngine
+        Get
+            Return DatabaseEngine.Oracle
+        End Get
+    End Property
+End Class
