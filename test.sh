@@ -10,6 +10,6 @@ tests=(tests/*/bin/Debug/*.Tests.dll)
 if [ -z "${DISPLAY:-}" ]; then xvfb=(xvfb-run -a -s "-screen 0 1280x1024x24"); else xvfb=(); fi
 "${xvfb[@]}" mono "$runner" "${tests[@]}" -parallel none -noshadow | tee build/test.log
 status=${PIPESTATUS[0]}
-awk '/Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+/ { gsub(",", ""); t += $2; e += $4; f += $6; s += $8 }
-     END { printf "%d passed, %d failed, %d skipped\n", t - f - e - s, f + e, s }' build/test.log
+grep -oE 'Total: *[0-9]+, Errors: *[0-9]+, Failed: *[0-9]+, Skipped: *[0-9]+' build/test.log | tr -dc '0-9,\n' |
+  awk -F, '{ t += $1; e += $2; f += $3; s += $4 } END { printf "%d passed, %d failed, %d skipped\n", t - f - e - s, f + e, s }'
 exit $status

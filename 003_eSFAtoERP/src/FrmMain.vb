@@ -29,7 +29,7 @@ Public Class FrmMain
         Application.DoEvents()
     End Sub
     Public Sub ToLs(ByVal sender As Object, ByVal e As EventArgs)
-        Invoke(New EventHandler(AddressOf AddT), sender)
+        Invoke(New EventHandler(AddressOf AddT), sender, e)
     End Sub
 
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -11,5 +11,10 @@ Namespace My
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
             Me.MinimumSplashScreenDisplayTime = 3000
         End Sub
+        
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.eSFA_to_ERP.FrmMain
+        End Sub
     End Class
 End Namespace

@@ -1,0 +1,21 @@
+#!/bin/sh
+# Builds eSFA to ERP with its plug-in and the stand-ins into build/bin, makes the databases in build/data
+# from the schema scripts and stubs/SampleData.sql (when missing, or again with --reset), makes the
+# watched folder build/watch and opens the window under Mono (inside Xvfb when there is no display).
+set -e
+cd "$(dirname "$0")"
+for p in 003_eSFAtoERP/src/eSFAtoERP.vbproj 005_SAPB1Jaltatia/src/SAPB1Jaltatia.vbproj \
+         stubs/SqlServerStandIn/SqlServerStandIn.vbproj stubs/SAPbobsCOM/SAPbobsCOM.StandIn.csproj; do
+  dotnet build "$p" -nologo -v q -clp:ErrorsOnly
+done
+mkdir -p build/data build/watch
+db() { mono build/bin/SqlServerStandIn.exe build/data "$@"; }
+if [ "$1" = "--reset" ] || [ ! -f build/data/eSFA.db ]; then
+  db eSFA 005_SAPB1Jaltatia/src/Schema/eSFA.sql
+  db eSFAInterface 005_SAPB1Jaltatia/src/Schema/eSFAInterface.sql
+  db SBO_ERP stubs/ErpCompany.sql stubs/SampleData.sql
+fi
+cd build/bin
+export MONO_IOMAP=all
+if [ -n "$DISPLAY" ]; then exec mono eSFAtoERP.exe; fi
+exec xvfb-run -a -s "-screen 0 1280x800x24" mono eSFAtoERP.exe
