@@ -2,8 +2,8 @@ Imports System.Configuration
 
 ''' <summary>
 ''' The base of an ERP plug-in: what the program calls ([cInt].IIImplementation), the eSFA database,
-''' the plug-in's log, and the sync loops that only need the plug-in's senders. A plug-in overrides
-''' the members its ERP handles; the rest answer "[1]".
+''' the plug-in's log, and the sync loops that only need the plug-in's senders. A plug-in writes the
+''' MustOverride members and overrides the others its ERP handles; the rest answer "[1]".
 ''' </summary>
 Public MustInherit Class BaseImplementation
     Implements [cInt].IIImplementation
@@ -59,69 +59,22 @@ Public MustInherit Class BaseImplementation
 
 #Region "What the ERP plug-in overrides"
 
-    Public Overridable Function ConnectErp() As String Implements [cInt].IIImplementation.ConnectErp
-        Return NotHandled("ConnectErp")
-    End Function
-
-    Public Overridable Function DisconnectErp() As String Implements [cInt].IIImplementation.DisconnectErp
-        Return NotHandled("DisconnectErp")
-    End Function
-
-    Public Overridable Function CheckConnection() As Boolean Implements [cInt].IIImplementation.CheckConnection
-        Return False
-    End Function
-
-    Public Overridable Function IsErpConnected() As Boolean Implements [cInt].IIImplementation.IsErpConnected
-        Return False
-    End Function
-
-    Public Overridable Function SomethingToDo(ByVal whatToSync As String) As Boolean Implements [cInt].IIImplementation.SomethingToDo
-        Return False
-    End Function
-
-    Public Overridable Function SyncInvoices() As String Implements [cInt].IIImplementation.SyncInvoices
-        Return NotHandled("SyncInvoices")
-    End Function
-
-    Public Overridable Function SyncCreditNotes() As String Implements [cInt].IIImplementation.SyncCreditNotes
-        Return NotHandled("SyncCreditNotes")
-    End Function
-
-    Public Overridable Function SyncPayments() As String Implements [cInt].IIImplementation.SyncPayments
-        Return NotHandled("SyncPayments")
-    End Function
-
-    Public Overridable Function SyncPaymentsSubDep() As String
-        Return NotHandled("SyncPaymentsSubDep")
-    End Function
-
-    Public Overridable Function SyncDeposits() As String
-        Return NotHandled("SyncDeposits")
-    End Function
-
-    Public Overridable Function SendCreditNotes(ByVal theDt As DataRow, ByVal theDtDetail As DataTable) As String
-        Return NotHandled("SendCreditNotes")
-    End Function
-
-    Public Overridable Function SendInventoryTransfer(ByVal theDt As DataRow, ByVal theDtDetail As DataTable) As String
-        Return NotHandled("SendInventoryTransfer")
-    End Function
-
-    Public Overridable Function SendDraftTransfer(ByVal theDt As DataRow, ByVal theDtDetail As DataTable) As String
-        Return NotHandled("SendDraftTransfer")
-    End Function
-
-    Public Overridable Function SendSalesOrder(ByVal theSo As DataRow, ByVal theSoDetail As DataTable) As String
-        Return NotHandled("SendSalesOrder")
-    End Function
-
-    Public Overridable Function SendPayment(ByVal thePayment As DataRow, ByVal thePaymentCash As DataTable, ByVal thePaymentChecks As DataTable, ByVal thePaymentDeposits As DataTable, ByVal glAccount As String, ByVal comments As String, ByVal depositBol As String) As String
-        Return NotHandled("SendPayment")
-    End Function
-
-    Public Overridable Function SendPaymentSubDep(ByVal oInvoice As DataRow, ByVal glAccount As String, ByVal comments As String, ByVal depositBol As String, ByVal totaltopay As Double) As Object
-        Return NotHandled("SendPaymentSubDep")
-    End Function
+    Public MustOverride Function ConnectErp() As String Implements [cInt].IIImplementation.ConnectErp
+    Public MustOverride Function DisconnectErp() As String Implements [cInt].IIImplementation.DisconnectErp
+    Public MustOverride Function CheckConnection() As Boolean Implements [cInt].IIImplementation.CheckConnection
+    Public MustOverride Function IsErpConnected() As Boolean Implements [cInt].IIImplementation.IsErpConnected
+    Public MustOverride Function SomethingToDo(ByVal whatToSync As String) As Boolean Implements [cInt].IIImplementation.SomethingToDo
+    Public MustOverride Function SyncInvoices() As String Implements [cInt].IIImplementation.SyncInvoices
+    Public MustOverride Function SyncCreditNotes() As String Implements [cInt].IIImplementation.SyncCreditNotes
+    Public MustOverride Function SyncPayments() As String Implements [cInt].IIImplementation.SyncPayments
+    Public MustOverride Function SyncPaymentsSubDep() As String
+    Public MustOverride Function SyncDeposits() As String
+    Public MustOverride Function SendCreditNotes(ByVal theDt As DataRow, ByVal theDtDetail As DataTable) As String
+    Public MustOverride Function SendInventoryTransfer(ByVal theDt As DataRow, ByVal theDtDetail As DataTable) As String
+    Public MustOverride Function SendDraftTransfer(ByVal theDt As DataRow, ByVal theDtDetail As DataTable) As String
+    Public MustOverride Function SendSalesOrder(ByVal theSo As DataRow, ByVal theSoDetail As DataTable) As String
+    Public MustOverride Function SendPayment(ByVal thePayment As DataRow, ByVal thePaymentCash As DataTable, ByVal thePaymentChecks As DataTable, ByVal thePaymentDeposits As DataTable, ByVal glAccount As String, ByVal comments As String, ByVal depositBol As String) As String
+    Public MustOverride Function SendPaymentSubDep(ByVal oInvoice As DataRow, ByVal glAccount As String, ByVal comments As String, ByVal depositBol As String, ByVal totaltopay As Double) As Object
 
 #End Region
 
@@ -154,6 +107,11 @@ Public MustInherit Class BaseImplementation
     Public Overridable Function SyncDraftTransfers() As String
         Return SyncDocuments("SELECT * FROM t_draft_transfer WHERE esfa_status = '0'",
                              "t_draft_transfer", "t_draft_transfer_row", AddressOf SendDraftTransfer, "borradores de traslado")
+    End Function
+
+    ''' <summary>The program's transfer requests (STI) are this ERP's transfer drafts.</summary>
+    Public Overridable Function SyncInventoryTranfersRequest() As String Implements [cInt].IIImplementation.SyncInventoryTranfersRequest
+        Return SyncDraftTransfers()
     End Function
 
     ''' <summary>
@@ -199,10 +157,6 @@ Public MustInherit Class BaseImplementation
 #End Region
 
 #Region "What this ERP plug-in does not handle"
-
-    Public Overridable Function SyncInventoryTranfersRequest() As String Implements [cInt].IIImplementation.SyncInventoryTranfersRequest
-        Return NotHandled("SyncInventoryTranfersRequest")
-    End Function
 
     Public Overridable Function SyncResentPayments() As String Implements [cInt].IIImplementation.SyncResentPayments
         Return NotHandled("SyncResentPayments")

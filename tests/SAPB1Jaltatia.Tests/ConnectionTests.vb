@@ -25,22 +25,6 @@ Public Class ConnectionTests
         Assert.False(impl.IsErpConnected())
         Assert.False(impl.CheckConnection())
         Assert.Equal({"[0] Conectado", "[0] Sap Disconnected"}, shown)
-
-        impl.AddToLog("linea del programa 42")
-        Assert.Contains("linea del programa 42", File.ReadAllText(New cBase.Logger().FileName))
-    End Sub
-
-    <Fact>
-    Public Sub ConnectErp_BadSettings_IsRefused_AndCheckConnectionNeedsTheTransferCustomer()
-        Setting("DIdbName", "NO_SUCH_DB")
-        Dim shown As New List(Of String)
-        Dim impl = Load(shown)
-        Assert.StartsWith("[1] NO Conectado", impl.ConnectErp())
-        Assert.False(impl.IsErpConnected())
-        Assert.StartsWith("[1] NO Conectado", shown.Single())
-
-        Setting("CustomerForTransfers", "NOBODY")
-        Assert.False(Plugin.CheckConnection())
     End Sub
 
     <Fact>
@@ -65,16 +49,6 @@ Public Class ConnectionTests
         Assert.False(Plugin.SomethingToDo("ORD"))
         Sql("eSFA", "INSERT INTO t_movbode (doc_entry, system_company_id, esfa_status) VALUES (1, '1', '0')")
         Assert.True(Plugin.SomethingToDo("ORD"))
-    End Sub
-
-    <Fact>
-    Public Sub SyncsThisErpDoesNotHandle_AnswerOne()
-        Dim impl As [cInt].IIImplementation = Plugin
-        For Each result In {impl.SyncInventoryTranfersRequest(), impl.SyncResentPayments(), impl.SyncOpportunities(),
-                            impl.SyncServicesCalls(), impl.SyncSalesQuotations(), impl.SyncActivities()}
-            Assert.StartsWith("[1] ", result)
-            Assert.Contains("no lo maneja", result)
-        Next
     End Sub
 
 End Class

@@ -1,7 +1,7 @@
 Imports SAPbobsCOM
 Imports Xunit
 
-''' <summary>The base loops (cBase) through Sapb1's senders: sales orders, warehouse movements, transfers, drafts.</summary>
+''' <summary>The base loops (cBase) through Sapb1's senders: sales orders, warehouse movements, transfers, transfer requests (drafts).</summary>
 Public Class DocumentTests
     Inherits PluginTest
 
@@ -61,18 +61,17 @@ Public Class DocumentTests
     End Sub
 
     <Fact>
-    Public Sub SyncDraftTransfers_SendsDrafts_MarksOnesTheSenderFails()
+    Public Sub SyncInventoryTranfersRequest_SendsTheDraftTransfers_FailsOneWithoutLines()
         Sql("eSFA", "INSERT INTO t_draft_transfer VALUES (1, '1', '2024-05-02', '0', NULL, NULL), (2, '1', '2024-05-02', '0', NULL, NULL);" &
-                    "INSERT INTO t_draft_transfer_row VALUES (1, '1', 0, 'W3', 'IT1', 5), (2, '1', 0, 'W3', NULL, 1)")
+                    "INSERT INTO t_draft_transfer_row VALUES (1, '1', 0, 'W3', 'IT1', 5), (1, '1', 1, 'W4', 'IT2', 2)")
 
-        Assert.Equal("[0] Sincronizacion de borradores de traslado finalizado", Plugin.SyncDraftTransfers())
+        Assert.Equal("[0] Sincronizacion de borradores de traslado finalizado", Plugin.SyncInventoryTranfersRequest())
 
         Dim draft = Sent(Of StockTransferClass)("oStockTransferDraft").Single()
         Assert.Equal("1|" & draft.Key, Values("t_draft_transfer", 1, "esfa_status", "vm_reference"))
-        Dim line = Rows(draft.Value.Lines).Single()
-        Assert.Equal("C-TRASLADOS|2|W3|IT1|5", Text(draft.Value.CardCode, Field(draft.Value, "U_TipoPoliza"), line("WarehouseCode"), line("ItemCode"), line("Quantity")))
-        Assert.Equal("-", Values("t_draft_transfer", 2, "esfa_status"))
-        Assert.NotEqual("", Values("t_draft_transfer", 2, "error_description"))
+        Assert.Equal("C-TRASLADOS|2", Text(draft.Value.CardCode, Field(draft.Value, "U_TipoPoliza")))
+        Assert.Equal({"W3|IT1|5", "W4|IT2|2"}, Rows(draft.Value.Lines).Select(Function(l) Text(l("WarehouseCode"), l("ItemCode"), l("Quantity"))))
+        Assert.Equal("-|No se encontro detalle para este documento (2,1)", Values("t_draft_transfer", 2, "esfa_status", "error_description"))
     End Sub
 
 End Class
