@@ -323,17 +323,28 @@ Partial Public Class Sapb1
 
     ''' <summary>
     ''' The DocEntry of the ERP invoice already posted for an eSFA series and number (the
-    ''' U_DoctoSerieAdmin and U_DoctoNoAdmin that SendInvoiceCredit sets), or "" when there is none.
+    ''' U_DoctoSerieAdmin and U_DoctoNoAdmin that SendInvoiceCredit sets), or "" when there is none
+    ''' or the lookup fails.
     ''' </summary>
     Private Function GetSapDocEntry(theSeries As String, theDocNum As String) As String
         Dim sSql As String = "SELECT DocEntry FROM "
+        Dim result As String = ""
         If Not String.IsNullOrEmpty(ConfigurationManager.AppSettings("SAPLinkServer")) Then
             sSql &= "[" & ConfigurationManager.AppSettings("SAPLinkServer") & "]."
         End If
         sSql &= "[" & ConfigurationManager.AppSettings("DIdbName") & "].[dbo].[OINV] WHERE U_DoctoSerieAdmin = @series AND U_DoctoNoAdmin = @docnum"
-        Dim dt As DataTable = DBManager.GetRows(sSql, "OINV", "@series", theSeries, "@docnum", theDocNum)
-        MyLog.Log("GetSapDocEntry|" & sSql & "|" & theSeries & "|" & theDocNum & "|" & dt.Rows.Count)
-        Return If(dt.Rows.Count = 0, "", dt.Rows(0)("DocEntry").ToString())
+
+        Try
+
+            Dim dt As DataTable = DBManager.GetRows(sSql, "OINV", "@series", theSeries, "@docnum", theDocNum)
+            If dt.Rows.Count > 0 Then result = dt.Rows(0)("DocEntry").ToString()
+            MyLog.Log("GetSapDocEntry|" & sSql & "|" & theSeries & "|" & theDocNum & "|" & result)
+
+        Catch ex As Exception
+
+        End Try
+
+        Return result
     End Function
 
     ''' <summary>
