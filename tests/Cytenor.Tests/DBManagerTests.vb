@@ -49,6 +49,23 @@ Public Class DBManagerTests
     End Sub
 
     <Fact>
+    Public Sub Statements_run_with_a_transaction_id_are_undone_by_a_rollback_and_kept_by_a_commit()
+        Dim id As Integer = m.Transaction.IniciarTransaccion()
+        m.Query.From("T_USER").Insert("ID", CObj(3)).Insert("NAME", "cy").Insert("PRICE", CObj(3)).Insert("STATUS", "0")
+        Assert.Equal(1L, m.ExecuteNonQuery(id))
+        m.Query.Select("NAME").From("T_USER").Where("ID", R.Equals, "3")
+        Assert.Equal("cy", m.GetString(id))
+        m.Transaction.DeshacerTransaccion(id)
+        Assert.Equal("ana,bob", Names())
+
+        id = m.Transaction.IniciarTransaccion()
+        m.Query.From("T_USER").Insert("ID", CObj(3)).Insert("NAME", "cy").Insert("PRICE", CObj(3)).Insert("STATUS", "0")
+        Assert.Equal(1L, m.ExecuteNonQuery(id))
+        m.Transaction.ConfirmarTransaccion(id)
+        Assert.Equal("ana,bob,cy", Names())
+    End Sub
+
+    <Fact>
     Public Sub Update_writes_back_changed_added_and_deleted_rows()
         m.Query.From("T_USER").OrderBy("ID")
         Dim dt As DataTable = m.GetDatatable()

@@ -1,11 +1,14 @@
 Namespace Data
 ''' <summary>
 ''' The manager's open transactions, by id. The id -1 (or one not open) has none, and the manager
-''' then works on a connection of its own.
+''' then works on a connection of its own. A caller opens one with IniciarTransaccion, passes its id
+''' to the manager's calls, and ends it with ConfirmarTransaccion or DeshacerTransaccion, which close
+''' its connection.
 ''' </summary>
 Public Class DBTransaction
     Private DBManager As DBManager
     Private Transacciones As New Dictionary(Of Integer, IDbTransaction)
+    Private UltimoId As Integer = 0
 
     Public Sub New(ByVal manager As DBManager)
         Me.DBManager = manager
@@ -25,5 +28,38 @@ Public Class DBTransaction
         End If
         Return tran.Connection
     End Function
+
+    ''' <summary>
+    ''' Opens a connection of its own and begins a transaction on it; returns the transaction's id.
+    ''' </summary>
+    Public Function IniciarTransaccion() As Integer
+        Dim con As IDbConnection = DBManager.Factory.GetConnection()
+        con.Open()
+        UltimoId += 1
+        Transacciones.Add(UltimoId, con.BeginTransaction())
+        Return UltimoId
+    End Function
+
+    Public Sub ConfirmarTransaccion(ByVal intIdTransaccion As Integer)
+        Dim tran As IDbTransaction = DarTransaccion(intIdTransaccion)
+        Dim con As IDbConnection = tran.Connection
+        Transacciones.Remove(intIdTransaccion)
+        Try
+            tran.Commit()
+        Finally
+            con.Dispose()
+        End Try
+    End Sub
+
+    Public Sub DeshacerTransaccion(ByVal intIdTransaccion As Integer)
+        Dim tran As IDbTransaction = DarTransaccion(intIdTransaccion)
+        Dim con As IDbConnection = tran.Connection
+        Transacciones.Remove(intIdTransaccion)
+        Try
+            tran.Rollback()
+        Finally
+            con.Dispose()
+        End Try
+    End Sub
 End Class
 End Namespace
