@@ -4,12 +4,15 @@ Public Class HelperTests
 
     <Fact>
     Public Sub Encrypt_then_Decrypt_with_the_key_gives_the_text_back()
+        ' DES with the key's first 8 characters and the fixed IV, in base 64.
         Dim secret As String = Cytenor.Helper.Encrypt("clave ñ 123")
-        Assert.NotEqual("clave ñ 123", secret)
+        Assert.Equal("jiL5SGMo0N2ososVyWv6DQ==", secret)
         Assert.Equal("clave ñ 123", Cytenor.Helper.Decrypt(secret, "ENCRYPTION_KEY_PLACEHOLDER"))
         ' A wrong key does not throw: the error text comes back instead.
         Assert.NotEqual("clave ñ 123", Cytenor.Helper.Decrypt(secret, "OTHERKEY"))
-        Assert.NotEqual("", Cytenor.Helper.Decrypt("not base64!", "OTHERKEY"))
+        ' Text that is not base 64 gives back the message of the base-64 decoder's error.
+        Dim notBase64 As String = Assert.Throws(Of FormatException)(Function() Convert.FromBase64String("not base64!")).Message
+        Assert.Equal(notBase64, Cytenor.Helper.Decrypt("not base64!", "OTHERKEY"))
     End Sub
 
     <Fact>
