@@ -1,5 +1,6 @@
 -- Stand-in for the ERP company database (SQL Server stand-in, stubs/SqlServerStandIn): the tables the
--- plug-in reads by SQL and the DI API stand-in writes. Plain T-SQL, schema only.
+-- plug-in reads by SQL and the DI API stand-in writes, and the VAT rate of the tax code the program names
+-- (erpTaxCode), which the DI API stand-in derives a line's UnitPrice with. Plain T-SQL.
 
 CREATE TABLE OINV (
     DocEntry int NOT NULL PRIMARY KEY,
@@ -55,6 +56,16 @@ CREATE TABLE OWTQ (
     DocNum int NULL,
     DocStatus char(1) NOT NULL DEFAULT 'O'
 );
+GO
+
+CREATE TABLE OSTC (
+    Code nvarchar(8) NOT NULL PRIMARY KEY,
+    Name nvarchar(100) NULL,
+    Rate numeric(19,6) NOT NULL DEFAULT 0
+);
+GO
+
+INSERT INTO OSTC (Code, Name, Rate) VALUES ('IVA', 'IVA', 12);
 GO
 
 CREATE TABLE [@FE_RES] (

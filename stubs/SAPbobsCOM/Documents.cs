@@ -2,6 +2,7 @@
 // journal entries. Add refuses what the ERP refuses at once, else takes the next key of the object type and keeps
 // a copy in StandIn.Objects; an invoice becomes an open OINV row and a payment's SumApplied raises PaidToDate.
 using System;
+using System.Configuration;
 using System.Linq;
 
 namespace SAPbobsCOM
@@ -31,7 +32,7 @@ namespace SAPbobsCOM
 		public string CardCode { get => G<string>(); set => S(value); }
 		public int SalesPersonCode { get => G<int>(); set => S(value); }
 		public BoObjectTypes DocObjectCode { get => G<BoObjectTypes>(); set => S(value); }
-		public Document_Lines Lines => G<Document_Lines>() ?? Make<Document_Lines>(new Document_LinesClass());
+		public Document_Lines Lines => G<Document_Lines>() ?? Make<Document_Lines>(new Document_LinesClass { Company = company });
 		public string SeriesString { get => G<string>(); set => S(value); }
 		public int PaymentGroupCode { get => G<int>(); set => S(value); }
 
@@ -48,8 +49,9 @@ namespace SAPbobsCOM
 			if (type == BoObjectTypes.oInvoices)
 			{
 				key = StandIn.NextKey(type.ToString(), Convert.ToInt32(StandIn.Scalar(company.Db, "SELECT IFNULL(MAX(DocEntry), 0) FROM OINV")));
-				StandIn.Scalar(company.Db, "INSERT INTO OINV (DocEntry, DocNum, CardCode, DocStatus, PaidToDate) " +
-					"SELECT @p0, IFNULL(MAX(DocNum), 0) + 1, @p1, 'O', 0 FROM OINV", key, CardCode);
+				StandIn.Scalar(company.Db, "INSERT INTO OINV (DocEntry, DocNum, CardCode, DocStatus, PaidToDate, DocTotal, U_DoctoSerieAdmin, U_DoctoNoAdmin) " +
+					"SELECT @p0, IFNULL(MAX(DocNum), 0) + 1, @p1, 'O', 0, @p2, @p3, @p4 FROM OINV", key, CardCode, Total,
+					UserFields.Fields.Item("U_DoctoSerieAdmin").Value, UserFields.Fields.Item("U_DoctoNoAdmin").Value);
 			}
 			else key = StandIn.NextKey(type.ToString());
 			return company.Added(type.ToString(), key, Copy());
@@ -76,6 +78,7 @@ namespace SAPbobsCOM
 
 	public class Document_LinesClass : Lines, IDocument_Lines, Document_Lines
 	{
+		internal CompanyClass Company;
 		public int BaseType { get => G<int>(); set => S(value); }
 		public int BaseEntry { get => G<int>(); set => S(value); }
 		public int BaseLine { get => G<int>(); set => S(value); }
@@ -88,8 +91,13 @@ namespace SAPbobsCOM
 		public string WarehouseCode { get => G<string>(); set => S(value); }
 		public string COGSCostingCode { get => G<string>(); set => S(value); }
 		public double DiscountPercent { get => G<double>(); set => S(value); }
-		/// <summary>Until set, derived from the price after VAT (the stand-in knows no tax rates).</summary>
-		public double UnitPrice { get => Rows[Line].ContainsKey("UnitPrice") ? G<double>() : PriceAfterVAT; set => S(value); }
+		/// <summary>Until set, the price after VAT without the rate (OSTC) of the line's tax code, else of erpTaxCode's.</summary>
+		public double UnitPrice
+		{
+			get => Rows[Line].ContainsKey("UnitPrice") ? G<double>() : PriceAfterVAT / (1 + Convert.ToDouble(StandIn.Scalar(Company.Db,
+				"SELECT Rate FROM OSTC WHERE Code = @p0", TaxCode ?? ConfigurationManager.AppSettings["erpTaxCode"])) / 100);
+			set => S(value);
+		}
 		public string ProjectCode { get => G<string>(); set => S(value); }
 	}
 
@@ -119,18 +127,14 @@ namespace SAPbobsCOM
 		public string CounterReference { get => G<string>(); set => S(value); }
 		public string PayToCode { get => G<string>(); set => S(value); }
 
-		/// <summary>Each invoice line's SumApplied raises that OINV row's PaidToDate; paid in full, it closes.</summary>
+		/// <summary>Each invoice line's SumApplied raises that OINV row's PaidToDate; paid up to its DocTotal, it closes.</summary>
 		public int Add()
 		{
 			if (string.IsNullOrEmpty(CardCode)) return company.Fail(-10, "No business partner (CardCode) given");
 			foreach (var r in ((Record)Invoices).Rows.Where(r => r.ContainsKey("DocEntry")))
-			{
-				StandIn.Scalar(company.Db, "UPDATE OINV SET PaidToDate = PaidToDate + @p1 WHERE DocEntry = @p0", r["DocEntry"], r.TryGetValue("SumApplied", out var s) ? s : 0.0);
-				var total = StandIn.Find("oInvoices", r["DocEntry"]) is DocumentsClass d ? (object)d.Total
-					: Convert.ToInt64(StandIn.Scalar(company.Db, "SELECT COUNT(*) FROM pragma_table_info('OINV') WHERE name = 'DocTotal'")) > 0
-						? StandIn.Scalar(company.Db, "SELECT DocTotal FROM OINV WHERE DocEntry = @p0", r["DocEntry"]) : null;
-				if (total != null) StandIn.Scalar(company.Db, "UPDATE OINV SET DocStatus = 'C' WHERE DocEntry = @p0 AND PaidToDate >= @p1 - 0.005", r["DocEntry"], total);
-			}
+				StandIn.Scalar(company.Db, "UPDATE OINV SET PaidToDate = PaidToDate + @p1, " +
+					"DocStatus = CASE WHEN PaidToDate + @p1 >= DocTotal - 0.005 THEN 'C' ELSE DocStatus END WHERE DocEntry = @p0",
+					r["DocEntry"], r.TryGetValue("SumApplied", out var s) ? s : 0.0);
 			return company.Added(BoObjectTypes.oIncomingPayments.ToString(), StandIn.NextKey(BoObjectTypes.oIncomingPayments.ToString()), Copy());
 		}
 	}

@@ -24,7 +24,7 @@ Public Class InvoiceTests
             Assert.Equal(7, doc.SalesPersonCode)
             Assert.Equal(docEntry.ToString, Field(doc, "U_DoctoNoAdmin"))
             Assert.Equal("FS-P" & docEntry, doc.NumAtCard)
-            Assert.Equal("IT1", Rows(doc.Lines).Single()("ItemCode"))
+            Assert.Equal("IT1|0", Text(Rows(doc.Lines).Single()("ItemCode"), Math.Round(CDbl(Rows(doc.Lines).Single()("DiscountPercent")), 6)))
             ' payment group 4 of the customer: due 30 days after the eSFA due date
             Assert.Equal(New Date(2024, 6, 1), doc.DocDueDate)
         Next
@@ -69,6 +69,12 @@ Public Class InvoiceTests
         Dim resent = Sent(Of DocumentsClass)("oInvoices").Single()
         Assert.Equal("1|" & resent.Key, Values("t_invoice", 2, "esfa_status", "vm_reference"))
         Assert.Equal("2", Field(resent.Value, "U_DoctoNoAdmin"))
+
+        ' Resent again, the invoice the program posted is found in the ERP and not posted twice.
+        Sql("eSFA", "UPDATE t_invoice SET esfa_status = '7', vm_reference = NULL WHERE doc_entry = 2")
+        Plugin.SyncInvoices()
+        Assert.Equal("1|" & resent.Key, Values("t_invoice", 2, "esfa_status", "vm_reference"))
+        Assert.Single(Sent(Of DocumentsClass)("oInvoices"))
     End Sub
 
     <Fact>

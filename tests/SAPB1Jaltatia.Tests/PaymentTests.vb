@@ -56,19 +56,21 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
-    Public Sub SyncPayments_SubDeposits_PaysTheOpenInvoicesOfEachSlip_OrKeepsASlipOverTheirBalance()
+    Public Sub SyncPayments_SubDeposits_PaysTheOpenInvoicesOfEachSlip_InCashAndByDeposit_OrKeepsASlipOverTheirBalance()
         Setting("SubDeposits", "1")
         AddInvoice(1, "13", "esfa_status = '1', vm_reference = '1'")
-        Sql("SBO_ERP", "INSERT INTO OINV (DocEntry, DocNum, CardCode) VALUES (1, 1, 'C001')")
+        AddInvoice(2, "13", "esfa_status = '1', vm_reference = '2'")
+        Sql("SBO_ERP", "INSERT INTO OINV (DocEntry, DocNum, CardCode) VALUES (1, 1, 'C001'), (2, 2, 'C001')")
         AddDeposit()
+        AddPayment(2, 2)                             ' invoice A-2 paid in cash within DEP-5
         Sql("eSFA", "INSERT INTO t_bank_deposit_row VALUES (1, 'BI', '123', 'R-1', 100, '1', NULL), (1, 'BI', '123', 'R-2', 500, '1', NULL);" &
                     "INSERT INTO t_payment_x_deposit VALUES (1, '1', 'A', 1, 'DEP', 5, 'BOL-1', '2024-05-02', 'BI', 100, 100, '2024-05-02')")
 
         Assert.Equal("[0] Sincronizacion de pagos finalizado", Plugin.SyncPayments())
 
-        Dim payment = Sent(Of PaymentsClass)("oIncomingPayments").Values.Single()
-        Assert.Equal("100|1", Text(payment.CashSum, Rows(payment.Invoices).Single()("DocEntry")))
-        Assert.Equal("1101-09", payment.CashAccount)
+        Dim payments = Sent(Of PaymentsClass)("oIncomingPayments").Values
+        Assert.Equal({"112|2", "100|1"}, payments.Select(Function(p) Text(p.CashSum, Rows(p.Invoices).Single()("DocEntry"))))
+        Assert.Equal("1101-09", payments.Last().CashAccount)
         Assert.Equal("BOL-1", Field(Sent(Of DocumentsClass)("oInvoices")("1"), "U_Boleta1"))
         Assert.Equal("2|", Scalar("SELECT esfa_status || '|' || IFNULL(comments, '') FROM t_bank_deposit_row WHERE receipt_num = 'R-1'"))
         Assert.Equal("0|EL MONTO DEL DEPOSITO EXCEDE A LA SUMA DEL SALDO DE LAS FACTURAS ASOCIADAS",

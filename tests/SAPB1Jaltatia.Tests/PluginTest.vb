@@ -132,7 +132,7 @@ Public MustInherit Class PluginTest
     ''' <summary>A pending payment of C001 by U1 paying invoice A-invDocNum (112) in cash, within deposit DEP-5.</summary>
     Protected Shared Sub AddPayment(docEntry As Integer, invDocNum As Integer)
         Sql("eSFA", $"INSERT INTO t_payment (doc_entry, system_company_id, doc_date, card_code, slp_code, hand_written, esfa_status) VALUES ({docEntry}, '1', '2024-05-02', 'C001', 'U1', 'N', '0');" &
-                    $"INSERT INTO t_payment_invoices VALUES ({docEntry}, '1', 'A', {invDocNum}, 'DEP', 5, 112)")
+                    $"INSERT INTO t_payment_invoices VALUES ({docEntry}, '1', 'A', {invDocNum}, 'DEP', 5, 112, 112)")
     End Sub
 
 End Class

@@ -220,6 +220,7 @@ CREATE TABLE t_payment_invoices (
     dep_serie varchar(10) NULL,
     dep_doc_num int NULL,
     sum_applied numeric(19,6) NULL,
+    deposit_sum numeric(19,6) NULL,
     PRIMARY KEY (doc_entry, system_company_id, inv_serie, inv_doc_num)
 );
 GO
@@ -254,6 +255,7 @@ CREATE TABLE t_payment_checks (
     check_sum numeric(19,6) NULL,
     sum_applied numeric(19,6) NULL,
     trnsfrable char(1) NULL,
+    deposit_sum numeric(19,6) NULL,
     PRIMARY KEY (doc_entry, system_company_id, inv_serie, inv_doc_num, check_num)
 );
 GO
