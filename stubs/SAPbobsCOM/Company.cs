@@ -51,7 +51,6 @@ namespace SAPbobsCOM
 				case BoObjectTypes.oStockTransfer:
 				case BoObjectTypes.oInventoryTransferRequest:
 				case BoObjectTypes.oStockTransferDraft: return new StockTransferClass(this, Object);
-				case BoObjectTypes.oJournalEntries: return new JournalEntriesClass();
 				case BoObjectTypes.oBusinessPartners: return new BusinessPartnersClass { Company = this };
 			}
 			throw StandIn.Error("Object type " + Object + " is not available");

@@ -1,5 +1,5 @@
-// A stand-in for the ERP's DI API, for runs and tests here: documents, incoming payments, stock transfers and
-// journal entries. Add refuses what the ERP refuses at once, else takes the next key of the object type and keeps
+// A stand-in for the ERP's DI API, for runs and tests here: documents, incoming payments and stock transfers.
+// Add refuses what the ERP refuses at once, else takes the next key of the object type and keeps
 // a copy in StandIn.Objects; an invoice becomes an open OINV row and a payment's SumApplied raises PaidToDate.
 using System;
 using System.Configuration;
@@ -193,23 +193,5 @@ namespace SAPbobsCOM
 		public int BaseEntry { get => G<int>(); set => S(value); }
 		public int BaseLine { get => G<int>(); set => S(value); }
 		public InvBaseDocTypeEnum BaseType { get => G<InvBaseDocTypeEnum>(); set => S(value); }
-	}
-
-	public class JournalEntriesClass : Record, IJournalEntries, JournalEntries
-	{
-		public DateTime TaxDate { get => G<DateTime>(); set => S(value); }
-		public JournalEntries_Lines Lines => G<JournalEntries_Lines>() ?? Make<JournalEntries_Lines>(new JournalEntries_LinesClass());
-	}
-
-	public class JournalEntries_LinesClass : Lines, IJournalEntries_Lines, JournalEntries_Lines
-	{
-		public string AccountCode { get => G<string>(); set => S(value); }
-		public string ContraAccount { get => G<string>(); set => S(value); }
-		public double Credit { get => G<double>(); set => S(value); }
-		public double Debit { get => G<double>(); set => S(value); }
-		public DateTime DueDate { get => G<DateTime>(); set => S(value); }
-		public DateTime ReferenceDate1 { get => G<DateTime>(); set => S(value); }
-		public string ShortName { get => G<string>(); set => S(value); }
-		public DateTime TaxDate { get => G<DateTime>(); set => S(value); }
 	}
 }
