@@ -193,4 +193,39 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Close_asks_No_keeps_the_window_Yes_ends_the_application()
+        ' Yes calls Application.Exit, which first closes the window (disconnecting); cancelling that close
+        ' here stops Exit there and keeps the one window for the other tests.
+        Dim reason As CloseReason? = Nothing
+        Dim keep As FormClosingEventHandler = Sub(s, e)
+                                                  reason = e.CloseReason
+                                                  e.Cancel = True
+                                              End Sub
+        AddHandler W.Form.FormClosing, keep
+        Try
+            Assert.Equal("Esta seguro de cerrar el programa? se cerrará la interfaz",
+                         W.Answering("No", Sub() W.Call("btnClose_Click", Nothing, EventArgs.Empty)))
+            Assert.Null(reason)
+            Assert.True(W.Form.SapConnected)
+
+            W.Answering("Yes", Sub() W.Call("btnClose_Click", Nothing, EventArgs.Empty))
+        Finally
+            RemoveHandler W.Form.FormClosing, keep
+        End Try
+        Assert.Equal(CloseReason.ApplicationExitCall, reason)
+        Assert.False(W.Form.SapConnected)
+        Assert.False(W.Form.Watchfolder.EnableRaisingEvents)
+    End Sub
+
+    <Fact>
+    Public Sub Double_click_on_the_logo_asks_and_Yes_runs_a_sync()
+        Assert.Equal("Desea Sincronicar Todos los Objetos Ahora?", W.Answering("No", Sub() W.Call("pLogo_DoubleClick", Nothing, EventArgs.Empty)))
+        Assert.Empty(W.Lines("lstWatchLog"))
+
+        W.Answering("Yes", Sub() W.Call("pLogo_DoubleClick", Nothing, EventArgs.Empty))
+        Assert.Equal({"running Interface", "Interface Finished"}, W.Lines("lstWatchLog"))
+        InOrder(W.Lines("lstLog"), "Enviando Traslados de inventario Pendientes...", "Traslados Enviados...", "All Sync Done")
+    End Sub
+
 End Class

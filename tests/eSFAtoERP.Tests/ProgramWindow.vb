@@ -80,6 +80,31 @@ Public Class ProgramWindow
         Ui(Sub() GetType(eSFA_to_ERP.FrmMain).GetMethod(name, Flags).Invoke(Form, args))
     End Sub
 
+    ''' <summary>
+    ''' Runs an action that shows a MessageBox on the window's thread and clicks the box's button of that
+    ''' text (Mono's: "Yes", "No") once it is up; gives the question asked, Nothing when none was.
+    ''' </summary>
+    Public Function Answering(ByVal button As String, ByVal action As Action) As String
+        Dim question As String = Nothing
+        Dim answerer As New Thread(Sub()
+                                       Dim until As Date = Now.AddSeconds(10)
+                                       Do While question Is Nothing AndAlso Now < until
+                                           Thread.Sleep(50)
+                                           ' The box's modal loop runs this Invoke too.
+                                           Ui(Sub()
+                                                  Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot Form AndAlso f.Visible AndAlso f.Modal)
+                                                  If box Is Nothing Then Return
+                                                  question = CStr(box.GetType().GetField("msgbox_text", Flags).GetValue(box))
+                                                  box.Controls.OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
+                                              End Sub)
+                                       Loop
+                                   End Sub)
+        answerer.Start()
+        action()
+        answerer.Join()
+        Return question
+    End Function
+
     Public ReadOnly Property Plugin As [cInt].IIImplementation
         Get
             Return Member(Of [cInt].IIImplementation)("Impl")
