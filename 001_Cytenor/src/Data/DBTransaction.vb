@@ -41,22 +41,20 @@ Public Class DBTransaction
     End Function
 
     Public Sub ConfirmarTransaccion(ByVal intIdTransaccion As Integer)
-        Dim tran As IDbTransaction = DarTransaccion(intIdTransaccion)
-        Dim con As IDbConnection = tran.Connection
-        Transacciones.Remove(intIdTransaccion)
-        Try
-            tran.Commit()
-        Finally
-            con.Dispose()
-        End Try
+        TerminarTransaccion(intIdTransaccion, True)
     End Sub
 
     Public Sub DeshacerTransaccion(ByVal intIdTransaccion As Integer)
+        TerminarTransaccion(intIdTransaccion, False)
+    End Sub
+
+    ''' <summary>Commits (confirmar) or rolls back the transaction, then closes its connection.</summary>
+    Private Sub TerminarTransaccion(ByVal intIdTransaccion As Integer, ByVal confirmar As Boolean)
         Dim tran As IDbTransaction = DarTransaccion(intIdTransaccion)
         Dim con As IDbConnection = tran.Connection
         Transacciones.Remove(intIdTransaccion)
         Try
-            tran.Rollback()
+            If confirmar Then tran.Commit() Else tran.Rollback()
         Finally
             con.Dispose()
         End Try
