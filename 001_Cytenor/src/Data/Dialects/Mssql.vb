@@ -67,7 +67,7 @@ Public Class MSSQL
 
 #Region "Functions Builders"
     Function FunctionDateToString(expression As String) As String Implements IDialect.FunctionDateToString
-        Return String.Format("CONVERT(datetime, {0}, {1}) ", expression, DateDBFormat)
+        Return String.Format("CONVERT(VARCHAR, {0}, {1}) ", expression, DateDBFormat)
     End Function
 
     Function FunctionTrim(expression As String) As String Implements IDialect.FunctionTrim
