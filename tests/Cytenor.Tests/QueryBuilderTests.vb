@@ -11,7 +11,7 @@ Public Class QueryBuilderTests
 
     <Theory>
     <InlineData("MSSQL", "SELECT DISTINCT c.name AS 'Name', ISNULL(SUM(o.qty), '0') AS 'Total' FROM customer c LEFT JOIN orders o ON o.cust = c.id WHERE c.zone = 'N''1' AND (c.kind LIKE 'A%' OR c.kind IS NULL) AND o.day >  CONVERT(datetime, '15/03/2024 00:00:00',103)  GROUP BY c.name ORDER BY Total DESC, c.name ASC")>
-    <InlineData("Oracle", "SELECT DISTINCT c.name AS 'Name', NVL(SUM(o.qty), '0') AS 'Total' FROM customer c LEFT JOIN orders o ON o.cust = c.id WHERE c.zone = 'N''1' AND (c.kind LIKE 'A%' OR c.kind IS NULL) AND o.day >  TO_DATE('15/03/2024 00:00:00','DD-MM-YYYY HH24:MI:SS')  GROUP BY c.name ORDER BY Total DESC, c.name ASC")>
+    <InlineData("Oracle", "SELECT DISTINCT c.name AS ""Name"", NVL(SUM(o.qty), '0') AS ""Total"" FROM customer c LEFT JOIN orders o ON o.cust = c.id WHERE c.zone = 'N''1' AND (c.kind LIKE 'A%' OR c.kind IS NULL) AND o.day >  TO_DATE('15/03/2024 00:00:00','DD-MM-YYYY HH24:MI:SS')  GROUP BY c.name ORDER BY Total DESC, c.name ASC")>
     Public Sub Select_builds_the_dialects_statement(ByVal engine As String, ByVal expected As String)
         Dim m As DBManager = Manager(engine)
         Dim q As QueryBuilder = m.Query

@@ -39,7 +39,7 @@ Public Class Oracle
 
     ''' <summary>
     ''' Nothing counts as empty here, so the prefix and alias are skipped. Example: ("t", name,
-    ''' "Name") gives t.name AS 'Name'.
+    ''' "Name") gives t.name AS "Name".
     ''' </summary>
     Function SelectField(tableName As String, field As ExpressionBuilder, [alias] As String) As String Implements IDialect.SelectField
         Dim cmd As String = String.Empty
@@ -50,7 +50,7 @@ Public Class Oracle
         cmd &= field.expression
 
         If [alias] <> String.Empty Then
-            cmd &= " AS '" & [alias] & "'"
+            cmd &= " AS """ & [alias] & """"
         End If
 
         Return cmd
@@ -67,7 +67,7 @@ Public Class Oracle
 
 #Region "Functions Builders"
     Function FunctionDateToString(expression As String) As String Implements IDialect.FunctionDateToString
-        Return String.Format("TO_CHAR({0}, {1}) ", expression, DateDBFormat)
+        Return String.Format("TO_CHAR({0}, '{1}') ", expression, DateDBFormat)
     End Function
 
     Function FunctionTrim(expression As String) As String Implements IDialect.FunctionTrim
@@ -133,8 +133,8 @@ Public Class Oracle
         qry = qry.Replace("#min_date#", "TO_DATE('1','YYYY')")
         qry = qry.Replace("#MIN_DATE#", "TO_DATE('1','YYYY')")
 
-        qry = qry.Replace("#DATE_TO_STRING#", "TO_DATE")
-        qry = qry.Replace("#date_to_string#", "TO_DATE")
+        qry = qry.Replace("#DATE_TO_STRING#", "TO_CHAR")
+        qry = qry.Replace("#date_to_string#", "TO_CHAR")
         qry = qry.Replace("#date_to_string_format#", "'DD-MM-YYYY'")
         qry = qry.Replace("#DATE_TO_STRING_FORMAT#", "'DD-MM-YYYY'")
 
