@@ -19,28 +19,28 @@ Public Class Helper
 
     Public Shared Sub RefreshSession(ByVal strMsg As String, ByRef frmParent As System.Web.UI.Page)
         Dim sb As New StringBuilder
-        sb.Append("alert(""" & strMsg & """);" & vbCrLf)
+        sb.Append("alert(""" & HttpUtility.JavaScriptStringEncode(strMsg) & """);" & vbCrLf)
         sb.Append("window.parent.parent.parent.parent.location.reload();" & vbCrLf)
         frmParent.ClientScript.RegisterStartupScript(frmParent.GetType(), "AfxMsgBox", sb.ToString(), True)
     End Sub
 
     Public Shared Sub CloseWindow(ByVal strMsg As String, ByRef frmParent As System.Web.UI.Page)
         Dim sb As New StringBuilder
-        sb.Append("alert(""" & strMsg & """);" & vbCrLf)
+        sb.Append("alert(""" & HttpUtility.JavaScriptStringEncode(strMsg) & """);" & vbCrLf)
         sb.Append("window.close();" & vbCrLf)
         frmParent.ClientScript.RegisterStartupScript(frmParent.GetType(), "AfxMsgBox", sb.ToString(), True)
     End Sub
 
     Public Shared Sub AfxMsgBox(ByVal strMsg As String, ByRef frmParent As System.Web.UI.Page)
         Dim sb As New StringBuilder
-        sb.Append("alert(""" & strMsg & """);")
+        sb.Append("alert(""" & HttpUtility.JavaScriptStringEncode(strMsg) & """);")
         frmParent.ClientScript.RegisterStartupScript(frmParent.GetType(), "AfxMsgBox", sb.ToString(), True)
     End Sub
 
     Public Shared Sub CallFunction(ByVal strMsg As String, ByVal strFunctionName As String, ByRef frmParent As System.Web.UI.Page)
         Dim sb As New StringBuilder
         sb.Append("<script language='javascript'>")
-        sb.Append(strFunctionName & "(""" & strMsg & """);")
+        sb.Append(strFunctionName & "(""" & HttpUtility.JavaScriptStringEncode(strMsg) & """);")
         sb.Append("</script>")
         frmParent.ClientScript.RegisterStartupScript(frmParent.GetType(), "CallFunction", sb.ToString())
     End Sub
@@ -73,7 +73,7 @@ Public Class Helper
 
             Return System.Convert.ToBase64String(memStream.ToArray())
         Catch ex As Exception
-            Return ex.Message
+            Throw
         End Try
     End Function
 
@@ -98,7 +98,7 @@ Public Class Helper
             Dim encoding As System.Text.Encoding = System.Text.Encoding.UTF8
             Return encoding.GetString(memStream.ToArray)
         Catch ex As Exception
-            Return ex.Message
+            Throw
         End Try
     End Function
 

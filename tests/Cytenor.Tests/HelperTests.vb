@@ -8,11 +8,9 @@ Public Class HelperTests
         Dim secret As String = Cytenor.Helper.Encrypt("clave ñ 123")
         Assert.Equal("jiL5SGMo0N2ososVyWv6DQ==", secret)
         Assert.Equal("clave ñ 123", Cytenor.Helper.Decrypt(secret, "ENCRYPTION_KEY_PLACEHOLDER"))
-        ' A wrong key does not throw: the error text comes back instead.
-        Assert.NotEqual("clave ñ 123", Cytenor.Helper.Decrypt(secret, "OTHERKEY"))
-        ' Text that is not base 64 gives back the message of the base-64 decoder's error.
-        Dim notBase64 As String = Assert.Throws(Of FormatException)(Function() Convert.FromBase64String("not base64!")).Message
-        Assert.Equal(notBase64, Cytenor.Helper.Decrypt("not base64!", "OTHERKEY"))
+        ' A wrong key, or text that is not base 64, throws rather than giving the error text back.
+        Assert.Throws(Of Security.Cryptography.CryptographicException)(Function() Cytenor.Helper.Decrypt(secret, "OTHERKEY"))
+        Assert.Throws(Of FormatException)(Function() Cytenor.Helper.Decrypt("not base64!", "OTHERKEY"))
     End Sub
 
     <Fact>
