@@ -213,7 +213,7 @@ Public Class FrmMain
                 ' The next tick or file runs it.
                 If Impl.CheckConnection() Then
 
-                    If param.Contains("TI") Then
+                    If param.Replace("STI", "").Contains("TI") Then
                         WriteToLog("Enviando Traslados de inventario Pendientes...")
                         Impl.SyncInventoryTranfers()
                         WriteToLog("Traslados Enviados...")
@@ -280,7 +280,9 @@ Public Class FrmMain
                 Else
                     WriteToLog("Problema con la conexion encontrado...")
                     WriteToLog("Intentando reconectar, espere un momento...")
+                    Dim prevDisconnected As Date = LastDisconnected
                     btnStop_Click(Nothing, Nothing)
+                    LastDisconnected = prevDisconnected
                     btnStart_Click(Nothing, Nothing)
                     Exit Sub
                 End If

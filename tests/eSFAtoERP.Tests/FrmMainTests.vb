@@ -91,6 +91,11 @@ Public Class FrmMainTests
         Assert.DoesNotContain("Enviando Facturas Pendientes...", lines)
         Assert.DoesNotContain("Enviando las Solicitudes de Traslado Pendientes...", lines)
 
+        W.ClearLogs()
+        W.Setting("SyncParam", "STI")
+        W.Call("SyncAll")
+        Assert.DoesNotContain("Enviando Traslados de inventario Pendientes...", W.Lines("lstLog"))
+
         ' Only TI, INV, PYM, DEP and ORD can give the plug-in something to do.
         W.ClearLogs()
         W.Setting("SyncParam", "NC")
@@ -107,6 +112,7 @@ Public Class FrmMainTests
     Public Sub A_failed_connection_check_reconnects_instead_of_syncing()
         ' CheckConnection loads the business partner CustomerForTransfers.
         ProgramWindow.Sql("SBO_ERP", "DELETE FROM OCRD WHERE CardCode = 'C-TRASLADOS'")
+        W.Form.LastDisconnected = Today.AddDays(-1)
         Try
             W.Call("SyncAll")
         Finally
@@ -117,6 +123,8 @@ Public Class FrmMainTests
                 "[0] Sap Disconnected", "Conectando a SAP espere un momento...", "[0] Conectado")
         Assert.DoesNotContain("Enviando Traslados de inventario Pendientes...", lines)
         Assert.True(W.Form.SapConnected)
+        ' The reconnect keeps the day's automatic disconnect due.
+        Assert.Equal(Today.AddDays(-1), W.Form.LastDisconnected)
     End Sub
 
     <Fact>
