@@ -29,6 +29,9 @@ Partial Public Class Sapb1
         Dim lRowList As System.Data.DataSet = GetPendingCreditNotes()
         Dim lSql As New System.Text.StringBuilder
         Try
+            If lRowList Is Nothing Then
+                Return "[1] Error al consultar notas de credito pendientes"
+            End If
             For Each lRow As System.Data.DataRow In lRowList.Tables("t_credit_note").Rows
                 If lRow("canceled") = "Y" Then
                     lSql.Length = 0
@@ -44,10 +47,15 @@ Partial Public Class Sapb1
 
 
                 Dim lInvoiceData As DataSet = GetCreditNoteDetail(CStr(lRow("DOC_ENTRY")), CStr(lRow("SYSTEM_COMPANY_ID")))
-                If lInvoiceData.Tables(0).Rows.Count = 0 Then
+                If lInvoiceData Is Nothing Then
+                    RetVal = "[2] Error al consultar detalle de la nota de credito (" & lRow("DOC_ENTRY") & "," & lRow("SYSTEM_COMPANY_ID") & ")"
+                ElseIf lInvoiceData.Tables(0).Rows.Count = 0 Then
                     RetVal = "[1] No se encontro detalle para esta nota de credito (" & lRow("DOC_ENTRY") & "," & lRow("SYSTEM_COMPANY_ID") & ")"
                 Else
                     RetVal = SendCreditNotes(lRow, lInvoiceData?.Tables("t_credit_note_row"))
+                End If
+                If RetVal = "" Then
+                    RetVal = "[2] Compania ERP no conectada"
                 End If
                 If RetVal.Substring(0, 3) = "[0]" Then
                     ' Exito
@@ -177,6 +185,10 @@ Partial Public Class Sapb1
                 vCreditMemo.UserFields.Fields.Item("U_FE_MP_DocVin").Value = GetDocNum(CStr(DataSet.Tables("T_INVOICE").Rows(0)("VM_REFERENCE")))
 
                 Dim dtLineas As DataSet = GetInvoiceDetail(CStr(DataSet.Tables("T_INVOICE").Rows(0)("DOC_ENTRY")), CStr(DataSet.Tables("T_INVOICE").Rows(0)("SYSTEM_COMPANY_ID")))
+                If dtLineas Is Nothing Then
+                    SendCreditNotes = "[2] Error al consultar detalle de la factura para esta nota de credito."
+                    Exit Function
+                End If
                 If dtLineas.Tables(0).Rows.Count > 0 Then
                     'cargar lineas de documento
                     For i = 0 To dtLineas.Tables(0).Rows.Count - 1
@@ -229,6 +241,7 @@ Partial Public Class Sapb1
             MyLog.Log("GetPendingInvoices|" & lSql.ToString)
             lDs.Tables.Add(DBManager.GetDatatable(lSql.ToString, False, "t_credit_note", -1))
         Catch ex As Exception
+            MyLog.LogError(ex, "GetPendingCreditNotes")
             lDs = Nothing
         End Try
         Return lDs
@@ -249,6 +262,7 @@ Partial Public Class Sapb1
 
             lDs.Tables.Add(DBManager.GetDatatable(lSql.ToString, False, "t_credit_note_row", -1))
         Catch ex As Exception
+            MyLog.LogError(ex, "GetCreditNoteDetail")
             lDs = Nothing
         End Try
         Return lDs
@@ -340,6 +354,7 @@ Partial Public Class Sapb1
             lSql.Append("  AND SYSTEM_COMPANY_ID = '" & theCompany & "'")
             lDs.Tables.Add(DBManager.GetDatatable(lSql.ToString, False, "t_invoice_row", -1))
         Catch ex As Exception
+            MyLog.LogError(ex, "GetInvoiceDetail")
             lDs = Nothing
         End Try
         Return lDs
