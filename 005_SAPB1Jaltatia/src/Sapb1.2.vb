@@ -307,6 +307,8 @@ Partial Public Class Sapb1
         Catch ex As Exception
             ' On any error the caller gets Nothing, which SyncDepositsInst treats as "no
             ' deposits".
+            MyLog.LogError(ex, "GetDepositsInst")
+            WriteToUi("[1] " & ex.Message)
             ds = Nothing
         End Try
         Return ds
