@@ -21,6 +21,9 @@ Partial Public Class Sapb1
 
             'step 1: for each deposit in the database
             DsDepositos = GetPendingDepositsInst()
+            If DsDepositos Is Nothing Then
+                Return "[1] Error al consultar depósitos pendientes"
+            End If
             If DsDepositos IsNot Nothing AndAlso DsDepositos.Tables("t_bank_deposit").Rows.Count > 0 Then
                 WriteToUi("Total de Depositos " & DsDepositos.Tables("t_bank_deposit").Rows.Count.ToString)
                 'step 2: Get all payments inside a deposit
@@ -32,6 +35,10 @@ Partial Public Class Sapb1
                     'A DEPOSIT will have one or many PAYMENTS and every PAYMENT will have 0 or more : INVOICES, CHECKS or BANK TRANSFERS
 
                     Dim DsPayments As DataSet = GetPendingPaymentsInst(Row("serie_id"), Row("doc_num"), Row("system_company_id"))
+                    If DsPayments Is Nothing Then
+                        WriteToUi("Error al consultar pagos del depósito " & Row("serie_id") & "-" & Row("doc_num"))
+                        Continue For
+                    End If
 
                     If DsPayments IsNot Nothing AndAlso DsPayments.Tables("t_payment").Rows.Count > 0 Then
                         WriteToUi("Total de pagos en depósito " & Row("serie_id") & "-" & Row("doc_num") & " " & DsPayments.Tables("t_payment").Rows.Count.ToString)
@@ -48,6 +55,10 @@ Partial Public Class Sapb1
                             Dim DsThisPaymentChecks As DataSet = GetPaymentChecksInst(aThisRow("DOC_ENTRY"), aThisRow("SYSTEM_COMPANY_ID"))
                             'Payment Deposits
                             Dim DsThisPaymentDeposits As DataSet = GetPaymentDepositsInst(aThisRow("doc_entry"), aThisRow("system_company_id"))
+                            If DsThisPaymentInvoices Is Nothing OrElse DsThisPaymentChecks Is Nothing OrElse DsThisPaymentDeposits Is Nothing Then
+                                WriteToUi("Error al consultar el detalle del pago: DOC_ENTRY: " & aThisRow("DOC_ENTRY"))
+                                GoTo NextPayment
+                            End If
 
                             'Check Traslado checks
                             If DsThisPaymentChecks.Tables("t_payment_checks") IsNot Nothing AndAlso DsThisPaymentChecks.Tables("t_payment_checks").Rows.Count > 0 Then
@@ -166,6 +177,7 @@ NextPayment:
                     strSql.Append(" ,comments = '" & SqlText(Mid(PostDep, 1, 100)) & "' ")
                     strSql.Append(" WHERE SERIE_ID = '" & SqlText(Row("SERIE_ID")) & "'")
                     strSql.Append(" AND DOC_NUM = '" & SqlText(Row("DOC_NUM")) & "'")
+                    strSql.Append(" AND SYSTEM_COMPANY_ID = '" & SqlText(Row("SYSTEM_COMPANY_ID")) & "'")
 
                     WriteToUi("Depósito totalmente procesado " & Row("serie_id") & "-" & Row("doc_num"))
                     DBManager.ExecuteNonQuery(strSql.ToString, -1)
@@ -209,8 +221,8 @@ NextPayment:
             ds.Tables.Add(DBManager.GetDatatable(strSql.ToString, False, "t_bank_deposit", -1))
 
         Catch ex As Exception
-            ' Any error returns Nothing, which the caller treats the same as having no pending
-            ' deposits.
+            ' Any error returns Nothing, which the caller reports as a failed sync.
+            MyLog.LogError(ex, "GetPendingDepositsInst")
             ds = Nothing
         End Try
 
@@ -273,6 +285,7 @@ NextPayment:
             ds.Tables.Add(DBManager.GetDatatable(strSql.ToString, False, "t_payment", -1))
 
         Catch ex As Exception
+            MyLog.LogError(ex, "GetPendingPaymentsInst")
             ds = Nothing
         End Try
         Return ds
