@@ -81,15 +81,15 @@ Partial Public Class Sapb1
 
                     Dim sleeptime As Integer = 500
                     ' Integer.TryParse writes 0 when the setting is missing or not numeric, so the
-                    ' 500 default does not survive an absent setting and the retry then does not
-                    ' wait.
-                    Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTime"), sleeptime)
+                    ' 500 default is set again in that case.
+                    If Not Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTime"), sleeptime) Then sleeptime = 500
                     Threading.Thread.Sleep(sleeptime)
 
                     Dim maxtries As Integer = 3
-                    ' Integer.TryParse also writes 0 here. With 0 or a negative value, tries - 1
-                    ' never equals maxtries, so only a successful payment ends the loop.
-                    Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTries"), maxtries)
+                    ' A missing or non-numeric setting keeps the default of 3. With a configured 0
+                    ' or negative value, tries - 1 never equals maxtries, so only a successful
+                    ' payment ends the loop.
+                    If Not Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTries"), maxtries) Then maxtries = 3
                     ' tries starts at 1 and goes up after each failure. With maxtries 3, attempts
                     ' 1 to 3 fail, tries reaches 4, and the loop stops. minisum is still deducted
                     ' below, and returnval keeps the last failure text.
@@ -107,13 +107,6 @@ Partial Public Class Sapb1
             'Remove the already payed amount from the total deposit
             deptotal = deptotal - minisum
 
-            ' deptotal is recomputed for the next row, so this remainder only decides whether to
-            ' stop. Because minisum never exceeds deptotal, the loop stops once an invoice's
-            ' deposits are fully used. For example, 80 deposited against 100 applied leaves 0.
-            If deptotal <= 0 Then
-                Exit For
-            End If
-
         Next
 
         'Set User Fields Amount
@@ -127,7 +120,7 @@ Partial Public Class Sapb1
             Dim idx As Integer = 1
             Dim montoDep As Decimal
 
-            For Each drx As DataRow In dtPagosDep.Tables(0).Rows
+            For Each drx As DataRow In If(dtPagosDep IsNot Nothing, dtPagosDep.Tables(0), New DataTable).Rows
                 montoDep = drx("DEPOSIT_SUM")
 
                 ' Slots 1 and 2 take the first two deposit rows. Every later row overwrites slot
@@ -225,11 +218,11 @@ Partial Public Class Sapb1
                     rslok = False
 
                     Dim sleeptime As Integer = 500
-                    Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTime"), sleeptime)
+                    If Not Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTime"), sleeptime) Then sleeptime = 500
                     Threading.Thread.Sleep(sleeptime)
 
                     Dim maxtries As Integer = 3
-                    Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTries"), maxtries)
+                    If Not Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTries"), maxtries) Then maxtries = 3
                     If tries - 1 = maxtries Then
                         cls_helper.MyLog.Log("Maximos intentos alcanzados " & tries.ToString)
                         rslok = True
@@ -243,10 +236,6 @@ Partial Public Class Sapb1
 
             'Remove the already payed amount from the total deposit
             deptotal = deptotal - minisum
-
-            If deptotal <= 0 Then
-                Exit For
-            End If
 
         Next
 
@@ -339,11 +328,11 @@ Partial Public Class Sapb1
                     rslok = False
 
                     Dim sleeptime As Integer = 500
-                    Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTime"), sleeptime)
+                    If Not Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTime"), sleeptime) Then sleeptime = 500
                     Threading.Thread.Sleep(sleeptime)
 
                     Dim maxtries As Integer = 3
-                    Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTries"), maxtries)
+                    If Not Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTries"), maxtries) Then maxtries = 3
                     If tries - 1 = maxtries Then
                         cls_helper.MyLog.Log("Maximos intentos alcanzados " & tries.ToString)
                         rslok = True
@@ -357,10 +346,6 @@ Partial Public Class Sapb1
 
             'Remove the already payed amount from the total deposit
             deptotal = deptotal - minisum
-
-            If deptotal <= 0 Then
-                Exit For
-            End If
 
         Next
 
@@ -380,7 +365,7 @@ Partial Public Class Sapb1
             ' known to SAP.
             Dim theBankCode As String = Me.GetBank(theNewBancoCode)
 
-            For Each drx As DataRow In dtPagosSubdep.Tables(0).Rows
+            For Each drx As DataRow In If(dtPagosSubdep IsNot Nothing, dtPagosSubdep.Tables(0), New DataTable).Rows
 
                 montoSubdep = drx("CHECK_SUM")
                 Dim theNewBankCode As String = drx("BANCK_CODE")
@@ -409,10 +394,10 @@ Partial Public Class Sapb1
 
                     If theBankCode = theNewBancoCode And theNewBankCode = theBankCode Then
                         ' The third and later cheques are added onto the existing slot 3 value
-                        ' instead of overwriting it. Both values go through Int32.Parse.
-                        oInvoice.UserFields.Fields.Item("U_Cheque3").Value = (Int32.Parse(oInvoice.UserFields.Fields.Item("U_Cheque3").Value.ToString) + Int32.Parse(montoSubdep.ToString)).ToString
+                        ' instead of overwriting it. Both values are added as decimals.
+                        oInvoice.UserFields.Fields.Item("U_Cheque3").Value = (ToAmount(oInvoice.UserFields.Fields.Item("U_Cheque3").Value) + montoSubdep).ToString
                     Else
-                        oInvoice.UserFields.Fields.Item("U_ChequeOB3").Value = (Int32.Parse(oInvoice.UserFields.Fields.Item("U_ChequeOB3").Value.ToString) + Int32.Parse(montoSubdep.ToString)).ToString
+                        oInvoice.UserFields.Fields.Item("U_ChequeOB3").Value = (ToAmount(oInvoice.UserFields.Fields.Item("U_ChequeOB3").Value) + montoSubdep).ToString
                     End If
                 End If
                 idx += 1
@@ -462,6 +447,12 @@ Partial Public Class Sapb1
 
         Return theReturn
 
+    End Function
+
+    Private Function ToAmount(ByVal value As Object) As Decimal
+        Dim amount As Decimal
+        Decimal.TryParse(Convert.ToString(value), amount)
+        Return amount
     End Function
 
     ''' <summary>

@@ -62,14 +62,17 @@ Public Class PaymentTests
         AddInvoice(2, "13", "esfa_status = '1', vm_reference = '2'")
         Sql("SBO_ERP", "INSERT INTO OINV (DocEntry, DocNum, CardCode) VALUES (1, 1, 'C001'), (2, 2, 'C001')")
         AddDeposit()
-        AddPayment(2, 2)                             ' invoice A-2 paid in cash within DEP-5
+        AddInvoice(3, "13", "esfa_status = '1', vm_reference = '3'")
+        Sql("SBO_ERP", "INSERT INTO OINV (DocEntry, DocNum, CardCode) VALUES (3, 3, 'C001')")
+        AddPayment(2, 2)                             ' invoices A-2 and A-3 paid in cash within DEP-5
+        AddPayment(3, 3)
         Sql("eSFA", "INSERT INTO t_bank_deposit_row VALUES (1, 'BI', '123', 'R-1', 100, '1', NULL), (1, 'BI', '123', 'R-2', 500, '1', NULL);" &
                     "INSERT INTO t_payment_x_deposit VALUES (1, '1', 'A', 1, 'DEP', 5, 'BOL-1', '2024-05-02', 'BI', 100, 100, '2024-05-02')")
 
         Assert.Equal("[0] Sincronizacion de pagos finalizado", Plugin.SyncPayments())
 
         Dim payments = Sent(Of PaymentsClass)("oIncomingPayments").Values
-        Assert.Equal({"112|2", "100|1"}, payments.Select(Function(p) Text(p.CashSum, Rows(p.Invoices).Single()("DocEntry"))))
+        Assert.Equal({"112|2", "112|3", "100|1"}, payments.Select(Function(p) Text(p.CashSum, Rows(p.Invoices).Single()("DocEntry"))))
         Assert.Equal("1101-09", payments.Last().CashAccount)
         Assert.Equal("BOL-1", Field(Sent(Of DocumentsClass)("oInvoices")("1"), "U_Boleta1"))
         Assert.Equal("2|", Scalar("SELECT esfa_status || '|' || IFNULL(comments, '') FROM t_bank_deposit_row WHERE receipt_num = 'R-1'"))
