@@ -229,8 +229,8 @@ Partial Public Class Sapb1
             oDeposit = oDepositsService.GetDataInterface(SAPbobsCOM.DepositsServiceDataInterfaces.dsDeposit)
             oDeposit.DepositType = BoDepositTypeEnum.dtCash
             oDeposit.DepositCurrency = ConfigurationManager.AppSettings("Currency")
-            ' GetRouteAccount returns an empty string when the lookup fails, and that empty value
-            ' is passed on as the allocation account.
+            ' GetRouteAccount rethrows when the lookup fails, so the catch below reports the error
+            ' and no deposit is created.
             oDeposit.AllocationAccount = GetRouteAccount(drdep("Vendedor_id"))
             oDeposit.DepositAccount = drdep("GlAccount")
             oDeposit.TotalLC = drdep("Amount")
@@ -260,7 +260,7 @@ Partial Public Class Sapb1
     End Function
 
     ''' <summary>
-    ''' Returns the route's account from V_Vendedores. Any error yields an empty string.
+    ''' Returns the route's account from V_Vendedores. Any error is logged and rethrown.
     ''' </summary>
     Private Function GetRouteAccount(theSalesPerson As String) As String
         Dim sAccount As String = ""
@@ -271,6 +271,8 @@ Partial Public Class Sapb1
             sAccount = GetSingleValue(strSql)
             MyLog.Log("GetRouteAccount|" & strSql & "|" & sAccount)
         Catch ex As Exception
+            MyLog.Log("GetRouteAccount error " & ex.Message)
+            Throw
         End Try
         Return sAccount
     End Function
@@ -300,10 +302,9 @@ Partial Public Class Sapb1
             If _erpConn.Connected Then
                 Dim roleName As String = GetUserRole(theDt("ROUTE_ID"))
                 Dim sProovedor As StockTransfer
-                ' Contains does substring matching on the raw setting value, not matching against
-                ' a list of roles. A role that appears anywhere in the setting's text selects the
-                ' transfer-request path.
-                If ConfigurationManager.AppSettings("InventoryRequestRoles").Contains(roleName) Then
+                ' The setting is split into separate role ids, and only a role equal to one of
+                ' them selects the transfer-request path.
+                If Array.IndexOf(ConfigurationManager.AppSettings("InventoryRequestRoles").Split(New Char() {","c, ";"c, "|"c, " "c}, StringSplitOptions.RemoveEmptyEntries), Trim(roleName)) >= 0 Then
                     ' Only a transfer request gets CardCode from USER_ID and Comments from
                     ' TYPE_DOCUMENT; a stock transfer is created without either.
                     sProovedor = _erpConn.GetBusinessObject(BoObjectTypes.oInventoryTransferRequest)
@@ -399,13 +400,9 @@ Partial Public Class Sapb1
                                 cls_helper.MyLog.Log($"solicitud: {theDt("USER_NAME").ToString.Split("|")(0)}")
                                 ' The base request's status is read after the transfer was added.
                                 ' If OWTQ now shows it closed ('C'), the UDO document is closed
-                                ' too, and its line is still marked and updated afterwards.
+                                ' too, after its line is marked and updated.
                                 Dim solicitud_status = GetInventoryTransferRequestStatus(theDt("USER_NAME").ToString.Split("|")(0))
                                 cls_helper.MyLog.Log($"solicitud_status: {solicitud_status}")
-                                If solicitud_status = "C" Then
-                                    udoService.Close(generalParam)
-                                    cls_helper.MyLog.Log($"solicitud_closed")
-                                End If
                                 Dim detailLines As SAPbobsCOM.GeneralDataCollection = udoDoc.Child("D_SOLICITUD_D")
                                 Dim transferLine As SAPbobsCOM.GeneralData = Nothing
                                 ' USER_NAME for a "TR" row carries three pipe-separated keys: part
@@ -418,6 +415,10 @@ Partial Public Class Sapb1
                                 cls_helper.MyLog.Log($"PROPERTY SET")
                                 udoService.Update(udoDoc)
                                 cls_helper.MyLog.Log($"ADDED SERVICE")
+                                If solicitud_status = "C" Then
+                                    udoService.Close(generalParam)
+                                    cls_helper.MyLog.Log($"solicitud_closed")
+                                End If
                                 ' The COM references are released explicitly so the DI API objects
                                 ' do not stay alive until garbage collection.
                                 Marshal.ReleaseComObject(udoService)
@@ -468,12 +469,11 @@ Partial Public Class Sapb1
                 $"SELECT DocStatus " &
                 $"  from {ConfigurationManager.AppSettings("DIdbName")}.dbo.OWTQ " &
                 $" where DocEntry = '{Replace(docEntry, "'", "''")}'"
-        ' This overwrites the shared _startTime. When called from SendInventoryTransfer, the
-        ' elapsed time that method reports counts only from this point on.
-        _startTime = Now
+        ' A local start time is used so the shared _startTime of a calling method stays intact.
+        Dim queryStart As DateTime = Now
         Dim theValue = GetSingleValue(theSql)
-        _elapsedTime = Now.Subtract(_startTime)
-        MyLog.Log($"getInventoryTransferRequestStatus|{_elapsedTime.TotalSeconds.ToString}|{theSql}")
+        Dim queryElapsed As TimeSpan = Now.Subtract(queryStart)
+        MyLog.Log($"getInventoryTransferRequestStatus|{queryElapsed.TotalSeconds.ToString}|{theSql}")
         Return theValue
     End Function
 
