@@ -432,7 +432,9 @@ Partial Public Class Sapb1
                         ' 125, the discount is 100 - 100 * 100 / 125 = 20 percent.
                         Dim pricesinIVA = theInvoiceDetail.Rows(i)("BASE_QTY") / 1.12
                         cls_helper.MyLog.Log("precio original: " & pricesinIVA)
-                        vInvoice.Lines.DiscountPercent = (100 - ((pricesinIVA * 100.0R) / (vInvoice.Lines.UnitPrice)))
+                        If vInvoice.Lines.UnitPrice <> 0 Then
+                            vInvoice.Lines.DiscountPercent = (100 - ((pricesinIVA * 100.0R) / (vInvoice.Lines.UnitPrice)))
+                        End If
 
                         cls_helper.MyLog.Log("Calculo de DiscountPercent: 100 -" & pricesinIVA & "* 100.0R / " & vInvoice.Lines.UnitPrice)
                         cls_helper.MyLog.Log("vInvoice.Lines.UnitPrice: " & vInvoice.Lines.UnitPrice)

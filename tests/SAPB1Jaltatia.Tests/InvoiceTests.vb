@@ -12,11 +12,14 @@ Public Class InvoiceTests
         AddInvoice(3, "13")                          ' cash, no payment
         AddInvoice(4, "13", withLine:=False)
         AddPayment(4, 4)
+        AddInvoice(5, "2")                           ' credit, its one item free
+        Sql("eSFA", "UPDATE t_invoice_row SET price = 0, base_qty = 0 WHERE doc_entry = 5")
 
         Assert.Equal("[0] Sincronizacion de facturas finalizado", Plugin.SyncInvoices())
 
         Dim invoices = Sent(Of DocumentsClass)("oInvoices")
-        Assert.Equal(2, invoices.Count)
+        Assert.Equal(3, invoices.Count)
+        Assert.Equal(0.0, invoices(Row("t_invoice", 5)("vm_reference").ToString).Lines.DiscountPercent)
         For Each docEntry In {1, 2}
             Dim doc = invoices(Row("t_invoice", docEntry)("vm_reference").ToString)
             Assert.Equal("1", Row("t_invoice", docEntry)("esfa_status"))
