@@ -60,7 +60,7 @@ Partial Public Class Sapb1
 
     Private Function CrearPagoFactura(oInvoice As DataRow, theSapDocEntry As Integer) As String
 
-        Dim result As String = "[0] Pago enviado para la factura " & theSapDocEntry
+        Dim result As String = "[9] Error | Factura no encontrada VM_REFERENCE = " & theSapDocEntry
         Dim ipago = CType(_erpConn.GetBusinessObject(BoObjectTypes.oIncomingPayments), Payments)
 
         Try
@@ -226,9 +226,9 @@ Partial Public Class Sapb1
                                 End If
                             Else
                                 If ds.Tables("T_PAYMENT_CHECKS").Rows(i - 1).Item("CHECK_DATE").ToString() = "Y" Then
-                                    oFactura.UserFields.Fields.Item("U_Cheque3").Value = (Integer.Parse(oFactura.UserFields.Fields.Item("U_Cheque3").Value.ToString()) + Integer.Parse(cheqSum.ToString())).ToString()
+                                    oFactura.UserFields.Fields.Item("U_Cheque3").Value = (ToAmount(oFactura.UserFields.Fields.Item("U_Cheque3").Value) + cheqSum).ToString()
                                 Else
-                                    oFactura.UserFields.Fields.Item("U_ChequeOB3").Value = (Integer.Parse(oFactura.UserFields.Fields.Item("U_ChequeOB3").Value.ToString()) + Integer.Parse(cheqSum.ToString())).ToString()
+                                    oFactura.UserFields.Fields.Item("U_ChequeOB3").Value = (ToAmount(oFactura.UserFields.Fields.Item("U_ChequeOB3").Value) + cheqSum).ToString()
                                 End If
 
 
@@ -241,7 +241,7 @@ Partial Public Class Sapb1
 
                     Catch ex As Exception
                         MyLog.Log("error Cheques" & ex.Message)
-                        depSum = Nothing
+                        Throw
                     End Try
 
                 End If
