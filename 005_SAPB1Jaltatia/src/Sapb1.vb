@@ -179,12 +179,13 @@ Partial Public Class Sapb1
                                         sResult = SendInvoiceCredit(DrInv, DBInvData.Tables("t_invoice_row"))
 
                                         If sResult.Substring(0, 3) = "[0]" Then
-                                            ' bProcesado is cleared because the invoice row is
-                                            ' updated right here, before the payment is created.
-                                            ' The final status block is then skipped for this row.
-                                            ' If the payment fails, error_code stays '9' and
-                                            ' vm_reference is already saved, so when this row is
-                                            ' picked up again it takes the payment-only branch
+                                            ' bProcesado is cleared while the invoice row is
+                                            ' updated right here, before the payment is created,
+                                            ' and set again once the payment has been attempted so
+                                            ' the final status block records its outcome.
+                                            ' If the payment fails, vm_reference is already saved,
+                                            ' so when this row is picked up again it takes a
+                                            ' payment-only branch
                                             ' instead of sending the invoice a second time.
                                             bProcesado = False
                                             SQLBuffer.Length = 0
@@ -205,8 +206,10 @@ Partial Public Class Sapb1
                                             ' numeric. A FormatException here is not caught by the
                                             ' inner Try, so it reaches the outer Catch and stops
                                             ' the remaining invoices.
-                                            sResult = CrearPagoFactura(DrInv, Integer.Parse(sResult.Split("|")(1).Trim))
+                                            Dim sInvRef As String = sResult.Split("|")(1).Trim
+                                            sResult = CrearPagoFactura(DrInv, Integer.Parse(sInvRef))
                                             cls_helper.MyLog.Log("iResult del pago " & sResult)
+                                            bProcesado = True
                                             If sResult.Substring(0, 3) = "[0]" Then
                                                 Try
                                                     Dim DBPaymentData As New DataSet
@@ -239,6 +242,7 @@ Partial Public Class Sapb1
                                                 Catch ex As Exception
                                                     cls_helper.MyLog.Log("Error al actualizar el pago de la factura " & DrInv("vm_reference") & ", Error:" & ex.Message)
                                                 End Try
+                                                sResult = "[0] Factura pagada |" & sInvRef
 
                                             End If
                                         Else
@@ -260,7 +264,7 @@ Partial Public Class Sapb1
                                                 DBPaymentData = GetPendingPaymentsInst(DrPayments.Tables("T_PAYMENT_CHECKS").Rows(0)("DEP_SERIE"), DrPayments.Tables("T_PAYMENT_CHECKS").Rows(0)("DEP_DOC_NUM"), DrInv("SYSTEM_COMPANY_ID"))
                                             End If
 
-                                            If Not DBPaymentData.Tables("t_payment") Is Nothing AndAlso DBPaymentData.Tables("t_payment").Rows.Count > 0 Then
+                                            If sResult.Substring(0, 3) = "[0]" AndAlso Not DBPaymentData.Tables("t_payment") Is Nothing AndAlso DBPaymentData.Tables("t_payment").Rows.Count > 0 Then
                                                 SQLBuffer.Length = 0
                                                 SQLBuffer.Append(" UPDATE " & ConfigurationManager.AppSettings.Item("eSFADB") & ".dbo.t_payment ")
                                                 SQLBuffer.Append(" SET esfa_status = '1', ")
@@ -294,7 +298,7 @@ Partial Public Class Sapb1
                                             DBPaymentData = GetPendingPaymentsInst(DrPayments.Tables("T_PAYMENT_CHECKS").Rows(0)("DEP_SERIE"), DrPayments.Tables("T_PAYMENT_CHECKS").Rows(0)("DEP_DOC_NUM"), DrInv("SYSTEM_COMPANY_ID"))
                                         End If
 
-                                        If Not DBPaymentData.Tables("t_payment") Is Nothing AndAlso DBPaymentData.Tables("t_payment").Rows.Count > 0 Then
+                                        If sResult.Substring(0, 3) = "[0]" AndAlso Not DBPaymentData.Tables("t_payment") Is Nothing AndAlso DBPaymentData.Tables("t_payment").Rows.Count > 0 Then
                                             SQLBuffer.Length = 0
                                             SQLBuffer.Append(" UPDATE " & ConfigurationManager.AppSettings.Item("eSFADB") & ".dbo.t_payment ")
                                             SQLBuffer.Append(" SET esfa_status = '1', ")

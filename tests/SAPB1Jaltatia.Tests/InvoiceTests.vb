@@ -81,18 +81,24 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub SyncInvoices_PaymentRetry_SendsTheInvoiceThenItsPayment()
+    Public Sub SyncInvoices_PaymentRetry_SendsTheInvoiceThenItsPayment_OrKeepsItWhenTheErpLacksTheInvoice()
         AddInvoice(1, "13", "error_code = '9'")
         AddPayment(7, 1)
+        ' A retry whose invoice the ERP does not have: no payment, the row stays to retry.
+        AddInvoice(2, "13", "error_code = '9', vm_reference = '999'")
+        AddPayment(8, 2)
+        Sql("eSFA", "UPDATE t_payment_invoices SET dep_doc_num = 6 WHERE doc_entry = 8")
 
         Plugin.SyncInvoices()
 
         Dim invoiceKey = Row("t_invoice", 1)("vm_reference").ToString
-        Assert.Equal("1", Row("t_invoice", 1)("esfa_status"))
+        Assert.Equal("1|", Values("t_invoice", 1, "esfa_status", "error_code"))
         Dim payment = Sent(Of PaymentsClass)("oIncomingPayments").Single()
         Assert.Equal(CInt(invoiceKey), Rows(payment.Value.Invoices).Single()("DocEntry"))
         Assert.Equal(112.0, payment.Value.CashSum)
         Assert.Equal("1|" & payment.Key, Values("t_payment", 7, "esfa_status", "vm_reference"))
+        Assert.Equal("9|Error | Factura no encontrada VM_REFERENCE = 999", Values("t_invoice", 2, "error_code", "error_description"))
+        Assert.Equal("0", Row("t_payment", 8)("esfa_status"))
     End Sub
 
     <Fact>
