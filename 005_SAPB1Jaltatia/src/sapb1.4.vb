@@ -55,7 +55,7 @@ Partial Public Class Sapb1
                 Else
                     depositLines = New DataTable("DepositosPago")
                     depositLines.Columns.Add("DEPOSIT_NUM", thePaymentDeposits("DEPOSIT_NUM").GetType)
-                    depositLines.Columns.Add("DEPOSIT_DATE", thePaymentDeposits("DEPOSIT_NUM").GetType)
+                    depositLines.Columns.Add("DEPOSIT_DATE", thePaymentDeposits("DEPOSIT_DATE").GetType)
                     depositLines.Columns.Add("BANK_ID", GetType(String))
                     depositLines.Columns.Add("Monto", GetType(Double))
                     depositLines.Rows.Add(thePaymentDeposits("DEPOSIT_NUM"), thePaymentDeposits("DEPOSIT_DATE"), thePaymentDeposits("BANK_ID"), Math.Round(thePaymentDeposits("sum_applied"), Precision))
