@@ -135,6 +135,9 @@ Public MustInherit Class BaseImplementation
                 Else
                     RetVal = theSender(lRow, lLines)
                 End If
+                If RetVal = "" Then
+                    RetVal = "[2] Compania ERP no conectada"
+                End If
                 If RetVal.Substring(0, 3) = "[0]" Then
                     DBManager.Execute("UPDATE " & theTable & " SET esfa_status = '1', vm_reference = @text" & lWhere, "@text", RetVal.Split("|"c)(1).Trim,
                                       "@doc_entry", lRow("doc_entry"), "@company", lRow("system_company_id"))
