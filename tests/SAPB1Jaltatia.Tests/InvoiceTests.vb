@@ -12,11 +12,14 @@ Public Class InvoiceTests
         AddInvoice(3, "13")                          ' cash, no payment
         AddInvoice(4, "13", withLine:=False)
         AddPayment(4, 4)
+        AddInvoice(5, "2")                           ' credit, its one item free
+        Sql("eSFA", "UPDATE t_invoice_row SET price = 0, base_qty = 0 WHERE doc_entry = 5")
 
         Assert.Equal("[0] Sincronizacion de facturas finalizado", Plugin.SyncInvoices())
 
         Dim invoices = Sent(Of DocumentsClass)("oInvoices")
-        Assert.Equal(2, invoices.Count)
+        Assert.Equal(3, invoices.Count)
+        Assert.Equal(0.0, invoices(Row("t_invoice", 5)("vm_reference").ToString).Lines.DiscountPercent)
         For Each docEntry In {1, 2}
             Dim doc = invoices(Row("t_invoice", docEntry)("vm_reference").ToString)
             Assert.Equal("1", Row("t_invoice", docEntry)("esfa_status"))
@@ -78,18 +81,24 @@ Public Class InvoiceTests
     End Sub
 
     <Fact>
-    Public Sub SyncInvoices_PaymentRetry_SendsTheInvoiceThenItsPayment()
+    Public Sub SyncInvoices_PaymentRetry_SendsTheInvoiceThenItsPayment_OrKeepsItWhenTheErpLacksTheInvoice()
         AddInvoice(1, "13", "error_code = '9'")
         AddPayment(7, 1)
+        ' A retry whose invoice the ERP does not have: no payment, the row stays to retry.
+        AddInvoice(2, "13", "error_code = '9', vm_reference = '999'")
+        AddPayment(8, 2)
+        Sql("eSFA", "UPDATE t_payment_invoices SET dep_doc_num = 6 WHERE doc_entry = 8")
 
         Plugin.SyncInvoices()
 
         Dim invoiceKey = Row("t_invoice", 1)("vm_reference").ToString
-        Assert.Equal("1", Row("t_invoice", 1)("esfa_status"))
+        Assert.Equal("1|", Values("t_invoice", 1, "esfa_status", "error_code"))
         Dim payment = Sent(Of PaymentsClass)("oIncomingPayments").Single()
         Assert.Equal(CInt(invoiceKey), Rows(payment.Value.Invoices).Single()("DocEntry"))
         Assert.Equal(112.0, payment.Value.CashSum)
         Assert.Equal("1|" & payment.Key, Values("t_payment", 7, "esfa_status", "vm_reference"))
+        Assert.Equal("9|Error | Factura no encontrada VM_REFERENCE = 999", Values("t_invoice", 2, "error_code", "error_description"))
+        Assert.Equal("0", Row("t_payment", 8)("esfa_status"))
     End Sub
 
     <Fact>
