@@ -5,15 +5,15 @@
 # again when Mono's single-instance start ends with "Could not open display" (5 tries at most).
 set -e
 cd "$(dirname "$0")"
-for p in 003_eSFAtoERP/src/eSFAtoERP.vbproj 005_SAPB1Jaltatia/src/SAPB1Jaltatia.vbproj \
+for p in eSFAtoERP/src/eSFAtoERP.vbproj SAPB1Jaltatia/src/SAPB1Jaltatia.vbproj \
          stubs/SqlServerStandIn/SqlServerStandIn.vbproj stubs/SAPbobsCOM/SAPbobsCOM.StandIn.csproj; do
   dotnet build "$p" -nologo -v q -clp:ErrorsOnly
 done
 mkdir -p build/data build/watch
 db() { mono build/bin/SqlServerStandIn.exe build/data "$@"; }
 if [ "$1" = "--reset" ] || [ ! -f build/data/eSFA.db ]; then
-  db eSFA 005_SAPB1Jaltatia/src/Schema/eSFA.sql
-  db eSFAInterface 005_SAPB1Jaltatia/src/Schema/eSFAInterface.sql
+  db eSFA SAPB1Jaltatia/src/Schema/eSFA.sql
+  db eSFAInterface SAPB1Jaltatia/src/Schema/eSFAInterface.sql
   db SBO_ERP stubs/ErpCompany.sql stubs/SampleData.sql
 fi
 cd build/bin

@@ -22,11 +22,11 @@ Public MustInherit Class PluginTest
 
     Protected Sub New()
         Dim repo As String = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(repo, "005_SAPB1Jaltatia"))
+        Do Until Directory.Exists(Path.Combine(repo, "SAPB1Jaltatia"))
             repo = Path.GetDirectoryName(repo.TrimEnd(Path.DirectorySeparatorChar))
         Loop
-        Scripts.CreateDatabase("data", "eSFA", Path.Combine(repo, "005_SAPB1Jaltatia", "src", "Schema", "eSFA.sql"))
-        Scripts.CreateDatabase("data", "eSFAInterface", Path.Combine(repo, "005_SAPB1Jaltatia", "src", "Schema", "eSFAInterface.sql"))
+        Scripts.CreateDatabase("data", "eSFA", Path.Combine(repo, "SAPB1Jaltatia", "src", "Schema", "eSFA.sql"))
+        Scripts.CreateDatabase("data", "eSFAInterface", Path.Combine(repo, "SAPB1Jaltatia", "src", "Schema", "eSFAInterface.sql"))
         Scripts.CreateDatabase("data", "SBO_ERP", Path.Combine(repo, "stubs", "ErpCompany.sql"))
         StandIn.Clear()
         Sql("eSFA", "INSERT INTO t_user VALUES ('U1', 7); INSERT INTO t_customer VALUES ('C001', 4);" &

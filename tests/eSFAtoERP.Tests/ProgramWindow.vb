@@ -28,7 +28,7 @@ Public Class ProgramWindow
         Do Until File.Exists(Path.Combine(repo, "start.sh"))
             repo = Path.GetDirectoryName(repo.TrimEnd(Path.DirectorySeparatorChar))
         Loop
-        Dim schema As String = Path.Combine(repo, "005_SAPB1Jaltatia", "src", "Schema")
+        Dim schema As String = Path.Combine(repo, "SAPB1Jaltatia", "src", "Schema")
         Scripts.CreateDatabase("../data", "eSFA", Path.Combine(schema, "eSFA.sql"))
         Scripts.CreateDatabase("../data", "eSFAInterface", Path.Combine(schema, "eSFAInterface.sql"))
         Scripts.CreateDatabase("../data", "SBO_ERP", Path.Combine(repo, "stubs", "ErpCompany.sql"), Path.Combine(repo, "stubs", "SampleData.sql"))

@@ -1,4 +1,4 @@
-// The DI API types and members that the plug-in (005_SAPB1Jaltatia) calls: for each, the IX interface with
+// The DI API types and members that the plug-in (SAPB1Jaltatia) calls: for each, the IX interface with
 // exactly those members and the X interface the plug-in names, plus the enums they take. Company, which the
 // plug-in creates with New, is the one ComImport interface: its CoClass is CompanyClass. Compiled into the
 // interop (Interop.SAPbobsCOM.csproj) and into the DI API stand-in (stubs/SAPbobsCOM), so it holds no

@@ -1,6 +1,6 @@
-// Types that the declarations of 004 (and 002) name but no file declares. Generated from the
+// Types that the interop's declarations name but no file declares. Generated from the
 // compiler's missing-type errors. Nothing here creates one or calls a member of one, so each is
-// empty and plain: an interface, or an enum where 004 passes it as a GetDataInterface number.
+// empty and plain: an interface, or an enum where the interop passes it as a GetDataInterface number.
 namespace SAPbobsCOM
 {
     public interface ActivityCheckIn { }
