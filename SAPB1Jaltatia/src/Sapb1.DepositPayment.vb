@@ -77,15 +77,15 @@ Partial Public Class Sapb1
                     MyLog.Log("InvToPay.Rows: " & InvToPay.Rows.Count)
                     ' The payment object already holds one empty invoice line, so Add and
                     ' SetCurrentLine are needed only from the second row on.
-                    For Each leitor As DataRow In InvToPay.Rows
+                    For Each invoiceRow As DataRow In InvToPay.Rows
                         If line > 0 Then
                             .Invoices.Add()
                             .Invoices.SetCurrentLine(line)
                         End If
-                        .Invoices.DocEntry = leitor("DocEntry")
-                        .Invoices.SumApplied = leitor("SumApplied")
+                        .Invoices.DocEntry = invoiceRow("DocEntry")
+                        .Invoices.SumApplied = invoiceRow("SumApplied")
                         line += 1
-                        MyLog.Log("DocEntry: " & leitor("DocEntry").ToString & " SumApplied: " & leitor("SumApplied").ToString)
+                        MyLog.Log("DocEntry: " & invoiceRow("DocEntry").ToString & " SumApplied: " & invoiceRow("SumApplied").ToString)
                     Next
 
                     ' Add returns 0 on success; on any other value the error text comes from

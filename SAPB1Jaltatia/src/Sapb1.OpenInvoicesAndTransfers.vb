@@ -301,22 +301,22 @@ Partial Public Class Sapb1
             ' string is still written to the UI with the elapsed time.
             If _erpConn.Connected Then
                 Dim roleName As String = GetUserRole(theDt("ROUTE_ID"))
-                Dim sProovedor As StockTransfer
+                Dim oTransfer As StockTransfer
                 ' The setting is split into separate role ids, and only a role equal to one of
                 ' them selects the transfer-request path.
                 If Array.IndexOf(ConfigurationManager.AppSettings("InventoryRequestRoles").Split(New Char() {","c, ";"c, "|"c, " "c}, StringSplitOptions.RemoveEmptyEntries), Trim(roleName)) >= 0 Then
                     ' Only a transfer request gets CardCode from USER_ID and Comments from
                     ' TYPE_DOCUMENT; a stock transfer is created without either.
-                    sProovedor = _erpConn.GetBusinessObject(BoObjectTypes.oInventoryTransferRequest)
-                    sProovedor.DocObjectCode = BoObjectTypes.oInventoryTransferRequest
-                    sProovedor.CardCode = theDt("USER_ID")
-                    sProovedor.Comments = theDt("TYPE_DOCUMENT")
+                    oTransfer = _erpConn.GetBusinessObject(BoObjectTypes.oInventoryTransferRequest)
+                    oTransfer.DocObjectCode = BoObjectTypes.oInventoryTransferRequest
+                    oTransfer.CardCode = theDt("USER_ID")
+                    oTransfer.Comments = theDt("TYPE_DOCUMENT")
                 Else
-                    sProovedor = _erpConn.GetBusinessObject(BoObjectTypes.oStockTransfer)
-                    sProovedor.DocObjectCode = BoObjectTypes.oStockTransfer
+                    oTransfer = _erpConn.GetBusinessObject(BoObjectTypes.oStockTransfer)
+                    oTransfer.DocObjectCode = BoObjectTypes.oStockTransfer
                 End If
 
-                With sProovedor
+                With oTransfer
                     .DocDate = theDt("DATE_")
                     .FromWarehouse = theDt("WAREHOUSE_ID")
                     .ToWarehouse = theDt("LOCATION_ID")
@@ -488,11 +488,11 @@ Partial Public Class Sapb1
         _startTime = Now
         Try
             If _erpConn.Connected Then
-                Dim sProovedor As StockTransfer
-                sProovedor = _erpConn.GetBusinessObject(BoObjectTypes.oStockTransferDraft)
-                sProovedor.DocObjectCode = BoObjectTypes.oStockTransferDraft
+                Dim oTransfer As StockTransfer
+                oTransfer = _erpConn.GetBusinessObject(BoObjectTypes.oStockTransferDraft)
+                oTransfer.DocObjectCode = BoObjectTypes.oStockTransferDraft
 
-                With sProovedor
+                With oTransfer
                     .CardCode = ConfigurationManager.AppSettings("CustomerForTransfers")
 
                     .DocDate = theDt("fecha")

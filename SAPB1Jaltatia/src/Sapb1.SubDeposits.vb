@@ -277,15 +277,15 @@ Partial Public Class Sapb1
                                 ProcesarPagoschequeSubdeposito(DsFacPendCheq, BankSumTotal, drdep)
                             End If
 
-                            Dim param4 As String = ""
+                            Dim rowComments As String = ""
 
                             sqlUpdate.Length = 0
 
                             sqlUpdate.Append(" UPDATE " & System.Configuration.ConfigurationManager.AppSettings("eSFADB") & ".dbo.t_bank_deposit_row ")
                             sqlUpdate.Append(" SET esfa_status = '2' ")
-                            ' param4 is always empty here, so a successful row has its
+                            ' rowComments is always empty here, so a successful row has its
                             ' comments cleared.
-                            sqlUpdate.Append(" ,comments = '" & Mid(param4.Replace("'", ""), 1, 1000) & "' ")
+                            sqlUpdate.Append(" ,comments = '" & Mid(rowComments.Replace("'", ""), 1, 1000) & "' ")
                             ' The staging row is found by five columns. All of them are
                             ' written as quoted text, including the numeric cash_sum.
                             sqlUpdate.Append(" WHERE doc_entry = '" & SqlValue(drdep("doc_entry")) & "'")

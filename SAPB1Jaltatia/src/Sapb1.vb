@@ -149,11 +149,11 @@ Partial Public Class Sapb1
                         '2020-08-18 , Chequear primero si existe la factura por series y doc_num para actualizar solo el estado
                         If DrInv("esfa_status") = "7" Then
                             WriteToUi("Intentando Reenvío de Factura " & DrInv("series") & "-" & DrInv("doc_num") & "....")
-                            Dim resultorver As String = GetSapDocEntry(DrInv("series"), DrInv("doc_num"))
-                            If resultorver <> "" Then
+                            Dim existingDocEntry As String = GetSapDocEntry(DrInv("series"), DrInv("doc_num"))
+                            If existingDocEntry <> "" Then
                                 cls_helper.MyLog.Log("factura ya existente " & DrInv("series") & "-" & DrInv("doc_num"))
                                 WriteToUi("factura ya existente " & DrInv("series") & "-" & DrInv("doc_num"))
-                                sResult = "[0] Factura enviada |" & resultorver
+                                sResult = "[0] Factura enviada |" & existingDocEntry
                                 bPagar = False
                             End If
                         End If
