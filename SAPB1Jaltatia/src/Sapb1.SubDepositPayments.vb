@@ -104,9 +104,6 @@ Partial Public Class Sapb1
             lastser = drInvoice("inv_serie").ToString
             lastinv = drInvoice("inv_doc_num").ToString
 
-            'Remove the already payed amount from the total deposit
-            deptotal = deptotal - minisum
-
         Next
 
         'Set User Fields Amount
@@ -234,9 +231,6 @@ Partial Public Class Sapb1
             lastser = drInvoice("inv_serie").ToString
             lastinv = drInvoice("inv_doc_num").ToString
 
-            'Remove the already payed amount from the total deposit
-            deptotal = deptotal - minisum
-
         Next
 
         'Set User Fields Amount
@@ -343,9 +337,6 @@ Partial Public Class Sapb1
 
             lastser = drInvoice("inv_serie").ToString
             lastinv = drInvoice("inv_doc_num").ToString
-
-            'Remove the already payed amount from the total deposit
-            deptotal = deptotal - minisum
 
         Next
 
