@@ -472,8 +472,7 @@ Partial Public Class Sapb1
         ' A local start time is used so the shared _startTime of a calling method stays intact.
         Dim queryStart As DateTime = Now
         Dim theValue = GetSingleValue(theSql)
-        Dim queryElapsed As TimeSpan = Now.Subtract(queryStart)
-        MyLog.Log($"getInventoryTransferRequestStatus|{queryElapsed.TotalSeconds.ToString}|{theSql}")
+        MyLog.Log($"getInventoryTransferRequestStatus|{Now.Subtract(queryStart).TotalSeconds.ToString}|{theSql}")
         Return theValue
     End Function
 
