@@ -91,8 +91,8 @@ Partial Public Class Sapb1
                     ' payment ends the loop.
                     If Not Integer.TryParse(ConfigurationManager.AppSettings("ResentSubDPaymentTries"), maxtries) Then maxtries = 3
                     ' tries starts at 1 and goes up after each failure. With maxtries 3, attempts
-                    ' 1 to 3 fail, tries reaches 4, and the loop stops. minisum is still deducted
-                    ' below, and returnval keeps the last failure text.
+                    ' 1 to 3 fail, tries reaches 4, and the loop stops. returnval keeps the last
+                    ' failure text.
                     If tries - 1 = maxtries Then
                         cls_helper.MyLog.Log("Maximos intentos alcanzados " & tries.ToString)
                         rslok = True
