@@ -24,7 +24,7 @@ Partial Public Class Sapb1
             If DsDepositos Is Nothing Then
                 Return "[1] Error al consultar depósitos pendientes"
             End If
-            If DsDepositos IsNot Nothing AndAlso DsDepositos.Tables("t_bank_deposit").Rows.Count > 0 Then
+            If DsDepositos.Tables("t_bank_deposit").Rows.Count > 0 Then
                 WriteToUi("Total de Depositos " & DsDepositos.Tables("t_bank_deposit").Rows.Count.ToString)
                 'step 2: Get all payments inside a deposit
                 For Each Row As Object In DsDepositos.Tables("t_bank_deposit").Rows
@@ -40,7 +40,7 @@ Partial Public Class Sapb1
                         Continue For
                     End If
 
-                    If DsPayments IsNot Nothing AndAlso DsPayments.Tables("t_payment").Rows.Count > 0 Then
+                    If DsPayments.Tables("t_payment").Rows.Count > 0 Then
                         WriteToUi("Total de pagos en depósito " & Row("serie_id") & "-" & Row("doc_num") & " " & DsPayments.Tables("t_payment").Rows.Count.ToString)
 
                         For Each aThisRow As DataRow In DsPayments.Tables("t_payment").Rows
