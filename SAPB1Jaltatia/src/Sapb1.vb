@@ -188,25 +188,25 @@ Partial Public Class Sapb1
                                             ' payment-only branch
                                             ' instead of sending the invoice a second time.
                                             bProcesado = False
+                                            Dim sInvRef As String = sResult.Split("|")(1).Trim
                                             SQLBuffer.Length = 0
                                             SQLBuffer.Append(" UPDATE t_invoice ")
                                             SQLBuffer.Append(" SET esfa_status = '1', ")
                                             ' The reference is the trimmed text after the first
                                             ' '|'. For example, "[0] Factura enviada |1234" gives
                                             ' "1234".
-                                            SQLBuffer.Append(" vm_reference = '" & SqlLiteral(sResult.Split("|")(1).Trim) & "' ")
+                                            SQLBuffer.Append(" vm_reference = '" & SqlLiteral(sInvRef) & "' ")
                                             SQLBuffer.Append(" WHERE DOC_ENTRY = '" & SqlLiteral(DrInv("DOC_ENTRY")) & "'")
                                             SQLBuffer.Append(" AND SYSTEM_COMPANY_ID = '" & SqlLiteral(DrInv("SYSTEM_COMPANY_ID")) & "'")
                                             cls_helper.MyLog.Log(SQLBuffer.ToString)
                                             DBManager.ExecuteNonQuery(SQLBuffer.ToString, -1)
 
                                             cls_helper.MyLog.Log("Enviando a Sap el pago de la Factura " & DrInv("DOC_ENTRY"))
-                                            cls_helper.MyLog.Log("vm_reference creado  " & sResult.Split("|")(1).Trim)
+                                            cls_helper.MyLog.Log("vm_reference creado  " & sInvRef)
                                             ' Integer.Parse needs the reference after '|' to be
                                             ' numeric. A FormatException here is not caught by the
                                             ' inner Try, so it reaches the outer Catch and stops
                                             ' the remaining invoices.
-                                            Dim sInvRef As String = sResult.Split("|")(1).Trim
                                             sResult = CrearPagoFactura(DrInv, Integer.Parse(sInvRef))
                                             cls_helper.MyLog.Log("iResult del pago " & sResult)
                                             bProcesado = True
