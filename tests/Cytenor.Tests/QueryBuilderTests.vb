@@ -60,15 +60,15 @@ Public Class QueryBuilderTests
     End Sub
 
     <Fact>
-    Public Sub Unquoted_values_between_case_and_skipped_parameters()
+    Public Sub Unquoted_values_between_case_literals_and_skipped_parameters()
         Dim q As QueryBuilder = New MssqlManager().Query
-        q.Select(q.AddExp("").Case("st", "'A'", "1", "'B'", "2", "0"), "k").From("t") _
+        q.Select(q.AddExp("").Case("st", "'A'", "1", "'B'", "2", "0"), "k").SelectLiteral("it's", "l").From("t") _
          .WhereFieldsEqual("t.a", "t.b") _
          .Where("t.c", R.Like, "t.pattern", False) _
-         .WhereParameter("t.d", R.Equals, "") _
+         .WhereParameter("t.d", R.Equals, "").WhereParameter("t.g", R.Equals, Nothing).WhereParameter(q.AddExp("t.h"), R.Equals, Nothing) _
          .WhereBetween(q.AddExp("t.e"), q.AddExp("1"), q.AddExp("9"), QueryBuilder.LogOps.Or) _
          .WhereIn("t.f", QueryBuilder.LogOps.And, "1", "2")
-        Assert.Equal("SELECT CASE st WHEN 'A' THEN 1 WHEN 'B' THEN 2 ELSE 0 END AS 'k' FROM t WHERE t.a = t.b AND t.c LIKE t.pattern OR t.e BETWEEN 1 AND 9 AND t.f IN (1, 2)", q.GetQueryString())
+        Assert.Equal("SELECT CASE st WHEN 'A' THEN 1 WHEN 'B' THEN 2 ELSE 0 END AS 'k', 'it''s' AS 'l' FROM t WHERE t.a = t.b AND t.c LIKE t.pattern OR t.e BETWEEN 1 AND 9 AND t.f IN (1, 2)", q.GetQueryString())
     End Sub
 
 End Class

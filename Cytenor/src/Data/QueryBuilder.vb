@@ -212,7 +212,7 @@ Public Class QueryBuilder
     End Function
 
     Public Function SelectLiteral(ByVal value As String, ByVal [alias] As String) As QueryBuilder
-        [Select]("'" + value + "'", [alias])
+        [Select]("'" + Replace(value, "'", "''") + "'", [alias])
         Return Me
     End Function
 
@@ -288,12 +288,12 @@ Public Class QueryBuilder
     End Function
 
     Public Function WhereParameter(ByVal field As String, ByVal relationalOperator As RelOps, ByVal parameter As Object) As QueryBuilder
-        WhereParameter(AddExp(field), relationalOperator, parameter.ToString, True)
+        WhereParameter(AddExp(field), relationalOperator, parameter, True)
         Return Me
     End Function
 
     Public Function WhereParameter(ByVal field As ExpressionBuilder, ByVal relationalOperator As RelOps, ByVal parameter As Object) As QueryBuilder
-        WhereParameter(field, relationalOperator, parameter.ToString, True)
+        WhereParameter(field, relationalOperator, parameter, True)
         Return Me
     End Function
 
