@@ -75,6 +75,13 @@ Public Class DBManagerTests
 
         Assert.Equal(3, m.Update("SELECT * FROM T_USER", dt))
         Assert.Equal("ann,cy", Names())
+
+        ' A subclass's GetDataset with commands hands back the adapter that writes the rows back.
+        Dim adap As IDbDataAdapter = Nothing
+        Dim ds As DataSet = m.Editable("SELECT * FROM T_USER", adap)
+        ds.Tables(0).Rows(0)("NAME") = "ana"
+        Assert.Equal(1, adap.Update(ds))
+        Assert.Equal("ana,cy", Names())
     End Sub
 
     <Fact>
@@ -83,6 +90,8 @@ Public Class DBManagerTests
         Assert.Equal("12", m.GetSequenceValue("S_USER"))
         m.Query.Select("value").From("DB_SEQUENCE").Where("name", R.Equals, "S_USER")
         Assert.Equal("12", m.GetString())
+        ' A sequence with no row raises instead of asking again and again.
+        Assert.ThrowsAny(Of Exception)(Function() m.GetSequenceValue("S_NONE"))
     End Sub
 
     <Fact>

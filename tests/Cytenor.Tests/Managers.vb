@@ -26,6 +26,11 @@ Public Class MssqlManager
             Return DatabaseEngine.MSSQL
         End Get
     End Property
+
+    ''' <summary>The rows of qry, and in adap the adapter with the commands that write them back.</summary>
+    Public Function Editable(ByVal qry As String, ByRef adap As IDbDataAdapter) As DataSet
+        Return GetDataset(qry, True, adap, -1)
+    End Function
 End Class
 
 Public Class OracleManager

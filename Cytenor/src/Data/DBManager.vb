@@ -101,7 +101,7 @@ Namespace Data
                 ' Es probable que el registro no exista por No se ha creado o por que no se ha inicializado el socio s
                 con.Close()
                 con.Dispose()
-                Return GetSequenceValue(sequenceName)
+                Err.Raise(Err.Number, "GetSequenceValue", ex.Message)
             End Try
 
             Try
@@ -321,7 +321,6 @@ Namespace Data
                 If Me(intIdTransaccion) Is Nothing Then
                     con.Dispose() 'Se cierra la conexion si es generada dentro de la transacción
                 End If
-                adap = Nothing
             End Try
             Return Nothing
         End Function
@@ -582,6 +581,9 @@ Namespace Data
             i_con.Open()
             adapter.FillSchema(ds_info, SchemaType.Source)
             adapter.Fill(ds_info)
+            If Me(intIdTransaccion) Is Nothing Then
+                i_con.Dispose() 'Se cierra la conexion si se generó una nueva conexión
+            End If
 
             For Each co_primary_key In ds_info.Tables(0).PrimaryKey
                 For Each co_row In co_schema_table.Rows
@@ -660,7 +662,7 @@ Namespace Data
                                         str_query = str_query & _string & Formatter.FormatDate(_row("ColumnName").ToString) & _
                                                             "=" & Formatter.FormatDate(str_date)
 
-                                        str_pre_select(int_row) += _string & _row("ColumnName").ToString & " = '#" & str_date & "#'"
+                                        str_pre_select(int_row) += _string & _row("ColumnName").ToString & " = #" & CDate(str_date).ToString("s") & "#"
                                     Case Else
                                         str_query = str_query & _string & _row("ColumnName").ToString & " = '" & Replace(row.Cells(_counter).Data.Text, "'", "''") & "'"
                                         str_pre_select(int_row) += _string & _row("ColumnName").ToString & " = '" & Replace(row.Cells(_counter).Data.Text, "'", "''") & "'"
