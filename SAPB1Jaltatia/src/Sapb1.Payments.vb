@@ -147,8 +147,13 @@ NextPayment:
 
                     End If
 
+                    ' A deposit with a payment still pending (skipped above) stays pending, so a later
+                    ' run posts that payment and then the deposit. Failed payments don't hold it.
+                    Dim DsLeft As DataSet = GetPendingPaymentsInst(Row("serie_id"), Row("doc_num"), Row("system_company_id"))
+                    If DsLeft IsNot Nothing AndAlso DsLeft.Tables("t_payment").Rows.Count > 0 Then Continue For
+
                     ' The deposit is marked '2' below whatever its payments returned, including
-                    ' when none were pending or all were skipped or failed.
+                    ' when none were pending or all failed.
                     Dim PostDep As String = ""
                     ' Only the exact value "1" posts deposits. Any other value, or a missing
                     ' setting, records "SIN_DEP|NA".
