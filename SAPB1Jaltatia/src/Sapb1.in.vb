@@ -178,7 +178,21 @@ Partial Public Class Sapb1
                         cls_helper.MyLog.Log("CheckPayments " & thePaymentChecks.Rows.Count.ToString)
                         Dim r As Integer = 0
                         Do Until r > thePaymentChecks.Rows.Count - 1
+                            ' As with cash, each row after the first adds a check line, which
+                            ' becomes the current one, and an invoice line, so row r fills check
+                            ' line r and pays invoice line r (a cash row's line, if any, is
+                            ' written over, as the deposit rows below do).
+                            If r > 0 Then
+                                incomingPayment.Checks.Add()
+                                incomingPayment.Invoices.Add()
+                                incomingPayment.Invoices.SetCurrentLine(r)
+                            End If
+                            incomingPayment.Checks.CheckNumber = thePaymentChecks.Rows(r).Item("check_num")
+                            incomingPayment.Checks.DueDate = CDate(thePaymentChecks.Rows(r).Item("check_date"))
+                            incomingPayment.Checks.BankCode = thePaymentChecks.Rows(r).Item("banck_code")
                             incomingPayment.Checks.CheckSum = Math.Round(CDec(thePaymentChecks.Rows(r).Item("sum_applied")), pymtPresion)
+                            incomingPayment.Invoices.DocEntry = thePaymentChecks.Rows(r).Item("VM_REFERENCE")
+                            incomingPayment.Invoices.SumApplied = Math.Round(CDec(thePaymentChecks.Rows(r).Item("sum_applied")), pymtPresion)
                             r += 1
                         Loop
                     End If

@@ -18,6 +18,10 @@ Public Class PaymentTests
         AddPayment(1, 1)
         Sql("eSFA", "INSERT INTO t_payment VALUES (2, '1', '2024-05-03', 'C001', 'U1', 'N', '0', NULL, NULL, NULL);" &
                     "INSERT INTO t_payment_x_deposit VALUES (2, '1', 'A', 1, 'TRF', 9, 'BOL-77', '2024-05-03', 'BI', 50, 50, '2024-05-03')")
+        AddInvoice(2, "13", "esfa_status = '1', vm_reference = '2'")    ' payment 3: two checks within DEP-5, for A-2 and A-3
+        AddInvoice(3, "13", "esfa_status = '1', vm_reference = '3'")
+        Sql("eSFA", "INSERT INTO t_payment VALUES (3, '1', '2024-05-03', 'C001', 'U1', 'N', '0', NULL, NULL, NULL);" &
+                    "INSERT INTO t_payment_checks VALUES (3, '1', 'A', 2, 'DEP', 5, '1001', '2024-05-03', 'BI', 100, 100, 'N', 100), (3, '1', 'A', 3, 'DEP', 5, '1002', '2024-05-04', 'BX', 200, 200, 'N', 200)")
 
         Assert.Equal("[0] Sincronizacion de pagos finalizado", Plugin.SyncPayments())
 
@@ -30,6 +34,10 @@ Public Class PaymentTests
         Assert.Equal("2|DEP_EF|" & deposit.Key, Values("t_bank_deposit", 1, "esfa_status", "comments"))
         Assert.Equal("1101-05|110101001|112", Text(deposit.Value.DepositAccount, deposit.Value.AllocationAccount, deposit.Value.TotalLC))
 
+        Dim checks = payments(Values("t_payment", 3, "vm_reference"))
+        Assert.Equal({"1001|2024-05-03|BI|100", "1002|2024-05-04|BX|200"}, Rows(checks.Checks).Select(Function(c) Text(c("CheckNumber"), CDate(c("DueDate")).ToString("yyyy-MM-dd"), c("BankCode"), c("CheckSum"))))
+        Assert.Equal({"2|100", "3|200"}, Rows(checks.Invoices).Select(Function(i) Text(i("DocEntry"), i("SumApplied"))))
+
         Dim transfer = payments(Values("t_payment", 2, "vm_reference"))
         Assert.Equal("1", Values("t_payment", 2, "esfa_status"))
         Assert.Equal("50|1", Text(transfer.TransferSum, Rows(transfer.Invoices).Single()("DocEntry")))
@@ -38,7 +46,7 @@ Public Class PaymentTests
     End Sub
 
     <Fact>
-    Public Sub SyncPayments_SkipsPaymentsOfUnsentInvoices_MarksRefusedOnes_DepositNotPostedWhenOff()
+    Public Sub SyncPayments_SkipsPaymentsOfUnsentInvoices_KeepingTheDepositPending_MarksRefusedOnes_DepositNotPostedWhenOff()
         Setting("PostDeposit", "0")
         AddInvoice(1, "13")
         AddInvoice(2, "13", "esfa_status = '1', vm_reference = '2'")
@@ -51,6 +59,12 @@ Public Class PaymentTests
 
         Assert.Equal("0", Values("t_payment", 1, "esfa_status"))
         Assert.Equal("-|1|Error |No business partner (CardCode) given", Values("t_payment", 2, "esfa_status", "error_code", "error_description"))
+        Assert.Equal("0|", Values("t_bank_deposit", 1, "esfa_status", "comments"))
+
+        ' Once its invoice is sent, the next run pays it and closes the deposit.
+        Sql("eSFA", "UPDATE t_invoice SET esfa_status = '1', vm_reference = '1' WHERE doc_entry = 1")
+        Plugin.SyncPayments()
+        Assert.Equal("1", Values("t_payment", 1, "esfa_status"))
         Assert.Equal("2|SIN_DEP|NA", Values("t_bank_deposit", 1, "esfa_status", "comments"))
         Assert.Empty(StandIn.Added("Deposits"))
     End Sub
